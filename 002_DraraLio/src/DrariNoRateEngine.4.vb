@@ -1,0 +1,350 @@
+Partial Public Class DrariNoRateEngine
+
+
+    ''' <summary>
+    ''' Fills column 2, the single simple-inflation column, for rows 0 to 44. Values never rise as
+    ''' the row index grows: 1.80 for rows 0 to 7, stepping down to 1.45 at row 44. No other column
+    ''' is touched, so this can run before or after InitInflationFactorsCompound.
+    ''' </summary>
+    Private Sub InitInflationFactorsSimple()
+        InflationFactors(0, 2) = 1.8
+        InflationFactors(1, 2) = 1.8
+        InflationFactors(2, 2) = 1.8
+        InflationFactors(3, 2) = 1.8
+        InflationFactors(4, 2) = 1.8
+        InflationFactors(5, 2) = 1.8
+        InflationFactors(6, 2) = 1.8
+        InflationFactors(7, 2) = 1.8
+        InflationFactors(8, 2) = 1.79
+        InflationFactors(9, 2) = 1.79
+        ' This is row 10, written through COUNT_MODE.
+        InflationFactors(COUNT_MODE, 2) = 1.78
+        InflationFactors(11, 2) = 1.77
+        InflationFactors(12, 2) = 1.76
+        InflationFactors(13, 2) = 1.76
+        ' This is row 14, written through COUNT_INFLATION.
+        InflationFactors(COUNT_INFLATION, 2) = 1.75
+        InflationFactors(15, 2) = 1.75
+        InflationFactors(16, 2) = 1.74
+        InflationFactors(17, 2) = 1.74
+        InflationFactors(18, 2) = 1.72
+        InflationFactors(19, 2) = 1.72
+        InflationFactors(20, 2) = 1.71
+        InflationFactors(21, 2) = 1.71
+        InflationFactors(22, 2) = 1.71
+        InflationFactors(23, 2) = 1.7
+        InflationFactors(24, 2) = 1.7
+        InflationFactors(25, 2) = 1.7
+        InflationFactors(26, 2) = 1.69
+        InflationFactors(27, 2) = 1.69
+        InflationFactors(28, 2) = 1.68
+        InflationFactors(29, 2) = 1.68
+        InflationFactors(30, 2) = 1.67
+        InflationFactors(31, 2) = 1.66
+        InflationFactors(32, 2) = 1.65
+        InflationFactors(33, 2) = 1.63
+        InflationFactors(34, 2) = 1.62
+        ' This is row 35, written through START_AGE. The compound columns below do the same.
+        InflationFactors(START_AGE, 2) = 1.61
+        InflationFactors(36, 2) = 1.59
+        InflationFactors(37, 2) = 1.57
+        InflationFactors(38, 2) = 1.56
+        InflationFactors(39, 2) = 1.56
+        InflationFactors(40, 2) = 1.55
+        InflationFactors(41, 2) = 1.54
+        InflationFactors(42, 2) = 1.5
+        InflationFactors(43, 2) = 1.48
+        InflationFactors(44, 2) = 1.45
+    End Sub
+
+    ''' <summary>
+    ''' Fills compound columns 3 to 8 with one block of 45 rows per column. Nothing is filled by a
+    ''' loop, so a row left out of a block keeps its prior value. Within each column values never
+    ''' rise with the row index. Within each row they fall from column 3 to column 8. For example,
+    ''' row 0 runs 2.49, 2.31, 2.11, 1.89, 1.66, 1.45, and row 44 runs 1.40, 1.39, 1.37, 1.34, 1.30,
+    ''' 1.25.
+    ''' </summary>
+    Private Sub InitInflationFactorsCompound()
+        ' Column 3 holds 2.49 for rows 0 to 5 and falls to 1.40 at row 44. From row 39 on it is
+        ' below the simple column: at row 39 it is 1.54 against 1.56, and at row 44 it is 1.40
+        ' against 1.45.
+        InflationFactors(0, 3) = 2.49
+        InflationFactors(1, 3) = 2.49
+        InflationFactors(2, 3) = 2.49
+        InflationFactors(3, 3) = 2.49
+        InflationFactors(4, 3) = 2.49
+        InflationFactors(5, 3) = 2.49
+        InflationFactors(6, 3) = 2.48
+        InflationFactors(7, 3) = 2.46
+        InflationFactors(8, 3) = 2.44
+        InflationFactors(9, 3) = 2.42
+        InflationFactors(COUNT_MODE, 3) = 2.4
+        InflationFactors(11, 3) = 2.38
+        InflationFactors(12, 3) = 2.35
+        InflationFactors(13, 3) = 2.34
+        InflationFactors(COUNT_INFLATION, 3) = 2.32
+        InflationFactors(15, 3) = 2.3
+        InflationFactors(16, 3) = 2.28
+        InflationFactors(17, 3) = 2.27
+        InflationFactors(18, 3) = 2.25
+        InflationFactors(19, 3) = 2.24
+        InflationFactors(20, 3) = 2.22
+        InflationFactors(21, 3) = 2.21
+        InflationFactors(22, 3) = 2.2
+        InflationFactors(23, 3) = 2.19
+        InflationFactors(24, 3) = 2.19
+        InflationFactors(25, 3) = 2.18
+        InflationFactors(26, 3) = 2.16
+        InflationFactors(27, 3) = 2.15
+        InflationFactors(28, 3) = 2.12
+        InflationFactors(29, 3) = 2.08
+        InflationFactors(30, 3) = 2.03
+        InflationFactors(31, 3) = 1.99
+        InflationFactors(32, 3) = 1.93
+        InflationFactors(33, 3) = 1.86
+        InflationFactors(34, 3) = 1.8
+        InflationFactors(START_AGE, 3) = 1.72
+        InflationFactors(36, 3) = 1.66
+        InflationFactors(37, 3) = 1.61
+        InflationFactors(38, 3) = 1.57
+        InflationFactors(39, 3) = 1.54
+        InflationFactors(40, 3) = 1.51
+        InflationFactors(41, 3) = 1.48
+        InflationFactors(42, 3) = 1.45
+        InflationFactors(43, 3) = 1.43
+        InflationFactors(44, 3) = 1.4
+        ' Column 4 holds 2.31 for rows 0 to 5 and falls to 1.39 at row 44.
+        InflationFactors(0, 4) = 2.31
+        InflationFactors(1, 4) = 2.31
+        InflationFactors(2, 4) = 2.31
+        InflationFactors(3, 4) = 2.31
+        InflationFactors(4, 4) = 2.31
+        InflationFactors(5, 4) = 2.31
+        InflationFactors(6, 4) = 2.3
+        InflationFactors(7, 4) = 2.27
+        InflationFactors(8, 4) = 2.26
+        InflationFactors(9, 4) = 2.24
+        InflationFactors(COUNT_MODE, 4) = 2.22
+        InflationFactors(11, 4) = 2.2
+        InflationFactors(12, 4) = 2.17
+        InflationFactors(13, 4) = 2.16
+        InflationFactors(COUNT_INFLATION, 4) = 2.13
+        InflationFactors(15, 4) = 2.11
+        InflationFactors(16, 4) = 2.1
+        InflationFactors(17, 4) = 2.09
+        InflationFactors(18, 4) = 2.07
+        InflationFactors(19, 4) = 2.06
+        InflationFactors(20, 4) = 2.05
+        InflationFactors(21, 4) = 2.04
+        InflationFactors(22, 4) = 2.03
+        InflationFactors(23, 4) = 2.02
+        InflationFactors(24, 4) = 2.01
+        InflationFactors(25, 4) = 2.0
+        InflationFactors(26, 4) = 1.99
+        InflationFactors(27, 4) = 1.98
+        InflationFactors(28, 4) = 1.96
+        InflationFactors(29, 4) = 1.94
+        InflationFactors(30, 4) = 1.91
+        InflationFactors(31, 4) = 1.88
+        InflationFactors(32, 4) = 1.84
+        InflationFactors(33, 4) = 1.77
+        InflationFactors(34, 4) = 1.72
+        InflationFactors(START_AGE, 4) = 1.66
+        InflationFactors(36, 4) = 1.61
+        InflationFactors(37, 4) = 1.56
+        InflationFactors(38, 4) = 1.53
+        InflationFactors(39, 4) = 1.5
+        InflationFactors(40, 4) = 1.48
+        InflationFactors(41, 4) = 1.46
+        InflationFactors(42, 4) = 1.43
+        InflationFactors(43, 4) = 1.41
+        InflationFactors(44, 4) = 1.39
+        ' Column 5 holds 2.11 for rows 0 to 6 and falls to 1.37 at row 44.
+        InflationFactors(0, 5) = 2.11
+        InflationFactors(1, 5) = 2.11
+        InflationFactors(2, 5) = 2.11
+        InflationFactors(3, 5) = 2.11
+        InflationFactors(4, 5) = 2.11
+        InflationFactors(5, 5) = 2.11
+        InflationFactors(6, 5) = 2.11
+        InflationFactors(7, 5) = 2.09
+        InflationFactors(8, 5) = 2.08
+        InflationFactors(9, 5) = 2.06
+        InflationFactors(COUNT_MODE, 5) = 2.04
+        InflationFactors(11, 5) = 2.02
+        InflationFactors(12, 5) = 2.0
+        InflationFactors(13, 5) = 1.98
+        InflationFactors(COUNT_INFLATION, 5) = 1.95
+        InflationFactors(15, 5) = 1.93
+        InflationFactors(16, 5) = 1.92
+        InflationFactors(17, 5) = 1.9
+        InflationFactors(18, 5) = 1.89
+        InflationFactors(19, 5) = 1.88
+        InflationFactors(20, 5) = 1.87
+        InflationFactors(21, 5) = 1.86
+        InflationFactors(22, 5) = 1.85
+        InflationFactors(23, 5) = 1.84
+        InflationFactors(24, 5) = 1.83
+        InflationFactors(25, 5) = 1.82
+        InflationFactors(26, 5) = 1.81
+        InflationFactors(27, 5) = 1.81
+        InflationFactors(28, 5) = 1.8
+        InflationFactors(29, 5) = 1.79
+        InflationFactors(30, 5) = 1.77
+        InflationFactors(31, 5) = 1.75
+        InflationFactors(32, 5) = 1.73
+        InflationFactors(33, 5) = 1.69
+        InflationFactors(34, 5) = 1.64
+        InflationFactors(START_AGE, 5) = 1.6
+        InflationFactors(36, 5) = 1.55
+        InflationFactors(37, 5) = 1.5
+        InflationFactors(38, 5) = 1.48
+        InflationFactors(39, 5) = 1.46
+        InflationFactors(40, 5) = 1.44
+        InflationFactors(41, 5) = 1.43
+        InflationFactors(42, 5) = 1.41
+        InflationFactors(43, 5) = 1.39
+        InflationFactors(44, 5) = 1.37
+        ' Column 6 holds 1.89 for rows 0 to 6 and falls to 1.34 at row 44. Rows 26 to 28 are all
+        ' 1.64.
+        InflationFactors(0, 6) = 1.89
+        InflationFactors(1, 6) = 1.89
+        InflationFactors(2, 6) = 1.89
+        InflationFactors(3, 6) = 1.89
+        InflationFactors(4, 6) = 1.89
+        InflationFactors(5, 6) = 1.89
+        InflationFactors(6, 6) = 1.89
+        InflationFactors(7, 6) = 1.88
+        InflationFactors(8, 6) = 1.87
+        InflationFactors(9, 6) = 1.86
+        InflationFactors(COUNT_MODE, 6) = 1.84
+        InflationFactors(11, 6) = 1.83
+        InflationFactors(12, 6) = 1.81
+        InflationFactors(13, 6) = 1.8
+        InflationFactors(COUNT_INFLATION, 6) = 1.76
+        InflationFactors(15, 6) = 1.75
+        InflationFactors(16, 6) = 1.74
+        InflationFactors(17, 6) = 1.72
+        InflationFactors(18, 6) = 1.71
+        InflationFactors(19, 6) = 1.7
+        InflationFactors(20, 6) = 1.69
+        InflationFactors(21, 6) = 1.68
+        InflationFactors(22, 6) = 1.67
+        InflationFactors(23, 6) = 1.66
+        InflationFactors(24, 6) = 1.66
+        InflationFactors(25, 6) = 1.65
+        InflationFactors(26, 6) = 1.64
+        InflationFactors(27, 6) = 1.64
+        InflationFactors(28, 6) = 1.64
+        InflationFactors(29, 6) = 1.63
+        InflationFactors(30, 6) = 1.62
+        InflationFactors(31, 6) = 1.61
+        InflationFactors(32, 6) = 1.59
+        InflationFactors(33, 6) = 1.56
+        InflationFactors(34, 6) = 1.53
+        InflationFactors(START_AGE, 6) = 1.5
+        InflationFactors(36, 6) = 1.47
+        InflationFactors(37, 6) = 1.44
+        InflationFactors(38, 6) = 1.42
+        InflationFactors(39, 6) = 1.41
+        InflationFactors(40, 6) = 1.39
+        InflationFactors(41, 6) = 1.38
+        InflationFactors(42, 6) = 1.37
+        InflationFactors(43, 6) = 1.35
+        InflationFactors(44, 6) = 1.34
+        ' Column 7 holds 1.66 for rows 0 to 7 and falls to 1.30 at row 44.
+        InflationFactors(0, 7) = 1.66
+        InflationFactors(1, 7) = 1.66
+        InflationFactors(2, 7) = 1.66
+        InflationFactors(3, 7) = 1.66
+        InflationFactors(4, 7) = 1.66
+        InflationFactors(5, 7) = 1.66
+        InflationFactors(6, 7) = 1.66
+        InflationFactors(7, 7) = 1.66
+        InflationFactors(8, 7) = 1.65
+        InflationFactors(9, 7) = 1.64
+        InflationFactors(COUNT_MODE, 7) = 1.63
+        InflationFactors(11, 7) = 1.62
+        InflationFactors(12, 7) = 1.61
+        InflationFactors(13, 7) = 1.6
+        InflationFactors(COUNT_INFLATION, 7) = 1.58
+        InflationFactors(15, 7) = 1.57
+        InflationFactors(16, 7) = 1.56
+        InflationFactors(17, 7) = 1.55
+        InflationFactors(18, 7) = 1.54
+        InflationFactors(19, 7) = 1.53
+        InflationFactors(20, 7) = 1.52
+        InflationFactors(21, 7) = 1.51
+        InflationFactors(22, 7) = 1.5
+        InflationFactors(23, 7) = 1.49
+        InflationFactors(24, 7) = 1.49
+        InflationFactors(25, 7) = 1.49
+        InflationFactors(26, 7) = 1.48
+        InflationFactors(27, 7) = 1.48
+        InflationFactors(28, 7) = 1.48
+        InflationFactors(29, 7) = 1.47
+        InflationFactors(30, 7) = 1.47
+        InflationFactors(31, 7) = 1.46
+        InflationFactors(32, 7) = 1.45
+        InflationFactors(33, 7) = 1.43
+        InflationFactors(34, 7) = 1.42
+        InflationFactors(START_AGE, 7) = 1.4
+        InflationFactors(36, 7) = 1.38
+        InflationFactors(37, 7) = 1.37
+        InflationFactors(38, 7) = 1.36
+        InflationFactors(39, 7) = 1.35
+        InflationFactors(40, 7) = 1.34
+        InflationFactors(41, 7) = 1.33
+        InflationFactors(42, 7) = 1.32
+        InflationFactors(43, 7) = 1.31
+        InflationFactors(44, 7) = 1.3
+        ' Column 8 is the flattest column: 1.45 for rows 0 to 9, falling to 1.25 at rows 43 and
+        ' 44. It stays below the simple column in every row.
+        InflationFactors(0, 8) = 1.45
+        InflationFactors(1, 8) = 1.45
+        InflationFactors(2, 8) = 1.45
+        InflationFactors(3, 8) = 1.45
+        InflationFactors(4, 8) = 1.45
+        InflationFactors(5, 8) = 1.45
+        InflationFactors(6, 8) = 1.45
+        InflationFactors(7, 8) = 1.45
+        InflationFactors(8, 8) = 1.45
+        InflationFactors(9, 8) = 1.45
+        InflationFactors(COUNT_MODE, 8) = 1.44
+        InflationFactors(11, 8) = 1.44
+        InflationFactors(12, 8) = 1.44
+        InflationFactors(13, 8) = 1.44
+        InflationFactors(COUNT_INFLATION, 8) = 1.43
+        InflationFactors(15, 8) = 1.42
+        InflationFactors(16, 8) = 1.41
+        InflationFactors(17, 8) = 1.4
+        InflationFactors(18, 8) = 1.39
+        InflationFactors(19, 8) = 1.38
+        InflationFactors(20, 8) = 1.37
+        InflationFactors(21, 8) = 1.36
+        InflationFactors(22, 8) = 1.35
+        InflationFactors(23, 8) = 1.34
+        InflationFactors(24, 8) = 1.34
+        InflationFactors(25, 8) = 1.34
+        InflationFactors(26, 8) = 1.33
+        InflationFactors(27, 8) = 1.33
+        InflationFactors(28, 8) = 1.33
+        InflationFactors(29, 8) = 1.33
+        InflationFactors(30, 8) = 1.33
+        InflationFactors(31, 8) = 1.33
+        InflationFactors(32, 8) = 1.32
+        InflationFactors(33, 8) = 1.31
+        InflationFactors(34, 8) = 1.31
+        InflationFactors(START_AGE, 8) = 1.3
+        InflationFactors(36, 8) = 1.3
+        InflationFactors(37, 8) = 1.29
+        InflationFactors(38, 8) = 1.29
+        InflationFactors(39, 8) = 1.29
+        InflationFactors(40, 8) = 1.28
+        InflationFactors(41, 8) = 1.26
+        InflationFactors(42, 8) = 1.26
+        InflationFactors(43, 8) = 1.25
+        InflationFactors(44, 8) = 1.25
+    End Sub
+
+End Class

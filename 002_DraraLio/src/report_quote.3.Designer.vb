@@ -1,0 +1,4 @@
+Partial Class report_quote
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
