@@ -1,5 +1,4 @@
 Imports DraraLio.DrariNoRateEngine.Enums
-Imports DraraLio.DrariNoRateEngine.Inputs
 
 Partial Public Class DrariNoRateEngine
 

@@ -2,9 +2,6 @@ Option Strict Off
 Option Explicit On
 
 Partial Public Class DrariNoRateEngine
-    Private Const START_AGE As Int32 = 35
-    Private Const COUNT_MODE As Int32 = 10
-    Private Const COUNT_INFLATION As Int32 = 14
 
 
     ''' <summary>

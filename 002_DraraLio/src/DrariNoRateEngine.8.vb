@@ -5,7 +5,6 @@ Partial Public Class DrariNoRateEngine
 	''' Age tables hold one row per age, indexed by age - START_AGE: age 35 is row 0, age 79 is row
 	''' 44, so COUNT_AGE is 45.
 	''' </summary>
-	Private Const COUNT_AGE As Integer = FINAL_AGE - START_AGE + 1
 	
 	'Factor Arrays
 	

@@ -262,15 +262,8 @@ Partial Public Class DrariNoRateEngine
         o.Total.Modal = RoundToPenny(Decimal.Divide(AnnualPremiumBeforeInflationAdjustments, modalDivisor))
 
         ' Inflation Adjustment
-        Dim ITQwInflationAdjustments As Decimal = 0D
-        Dim AnnualPremiumwInflationAdjustments As Decimal = 0D
-
-        ' For a state in none of the four refresh groups, both running values stay 0.
-        ' TotalWithInflationAdjustment then comes out as 0 rather than the plain total.
-        If isRefresh1State(i.State) = True Or isRefresh2State(i.State) = True Or isRefresh3State(i.State) = True Or isRefresh4State(i.State) = True Then
-            ITQwInflationAdjustments = ITQBeforeInflationAdjustments
-            AnnualPremiumwInflationAdjustments = AnnualPremiumBeforeInflationAdjustments
-        End If
+        Dim ITQwInflationAdjustments As Decimal = ITQBeforeInflationAdjustments
+        Dim AnnualPremiumwInflationAdjustments As Decimal = AnnualPremiumBeforeInflationAdjustments
 
         ' Refresh State Inflation 1
         If isRefresh1State(i.State) = True Then
