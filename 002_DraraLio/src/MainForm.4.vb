@@ -156,6 +156,38 @@ Partial Public Class Mainform
 		Return z
 	End Function
 
+	''' <summary>
+	''' assembleALLReports steps the progress bar three times for each quote.
+	''' </summary>
+	Private Function numberOfReportsSelected() As Integer
+		Return 3 * tlQuotes.Selection.Count
+	End Function
+
+	Private Sub PrintAction(ByVal pm As Quote_Print_Dialog.PrintModeEnum)
+		If qpb Is Nothing Then qpb = New Quote_Progress_Bar
+		Dim z As report_all_quotes = buildReport(pm)
+		qpb.Hide()
+		If z Is Nothing Then Exit Sub
+
+		Select Case pm
+			Case Quote_Print_Dialog.PrintModeEnum.PrintQuote
+				z.Print()
+			Case Quote_Print_Dialog.PrintModeEnum.PrintPreview
+				z.ShowPreviewDialog()
+			Case Quote_Print_Dialog.PrintModeEnum.SaveAPdfFile
+				SavePdfDialog.InitialDirectory = SavePDFInitialDirectory
+				SavePdfDialog.FileName = z.Name & ".pdf"
+				If SavePdfDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+					z.ExportToPdf(SavePdfDialog.FileName)
+					SavePDFInitialDirectory = Path.GetDirectoryName(SavePdfDialog.FileName)
+				End If
+			Case Quote_Print_Dialog.PrintModeEnum.EmailAPdfFile
+				Dim pdf As String = Path.Combine(Path.GetTempPath(), z.Name & ".pdf")
+				z.ExportToPdf(pdf)
+				StartDefaultMail(Subject:=z.Name, Attachment:=pdf)
+		End Select
+	End Sub
+
 #End Region
 
 #Region "Mail"
@@ -405,14 +437,14 @@ Partial Public Class Mainform
     End Sub
 
     '	***************************************************************************
-    Private Sub miPrint_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles miPrint.ItemClick
+    Private Sub miPrint_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles miPrint.ItemClick, biPrint.ItemClick
         '	***************************************************************************
 
         PrintAction(Quote_Print_Dialog.PrintModeEnum.PrintQuote)
     End Sub
 
     '	***************************************************************************
-    Private Sub miPrintPreview_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles miPrintPreview.ItemClick
+    Private Sub miPrintPreview_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles miPrintPreview.ItemClick, biPrintPreview.ItemClick
         '	***************************************************************************
 
         PrintAction(Quote_Print_Dialog.PrintModeEnum.PrintPreview)

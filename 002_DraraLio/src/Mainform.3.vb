@@ -679,6 +679,39 @@ Partial Public Class Mainform
         End If
     End Function
 
+    ''' <summary>
+    ''' Saves the client to quotes folder\AgentFileAs\FileAs\FileAs.uoq, the path OpenDocumentDialog
+    ''' reads, after the user confirms the names in Quote_Save_Client. Cancel writes nothing.
+    ''' </summary>
+    Private Function SaveClientDialog() As DialogResult
+        If Not checkAgentAndClientNames() Then Return DialogResult.Cancel
+        getActiveQuote(Me.tlQuotes.FocusedNode.Item(0))
+
+        Dim dd As New Quote_Save_Client
+        dd.ApplicationDefaultSettings = Me.ApplicationDefaultSettings
+        dd.ClientFullname = cd.ClientInfo.FullName
+        dd.SpouseFullname = cd.SpouseInfo.FullName
+        dd.AgentFullname = cd.AgentInfo.FullName
+        dd.AgentFileAs = cd.AgentInfo.FileAs
+        dd.FileAs = cd.FileAs
+        If dd.ShowDialog() <> Windows.Forms.DialogResult.OK Then Return DialogResult.Cancel
+
+        ' The names as confirmed in the dialog go back through the name boxes, which parse them.
+        cFullName.Text = dd.ClientFullname
+        sFullName.Text = dd.SpouseFullname
+        aFullname.Text = dd.AgentFullname
+        setDisplayNames()
+
+        Dim folder As String = System.IO.Path.Combine(ApplicationDefaultSettings.DefaultLocationForQuotes, dd.AgentFileAs)
+        folder = System.IO.Path.Combine(folder, dd.FileAs)
+        System.IO.Directory.CreateDirectory(folder)
+        FakeSave()
+        SaveDocument(System.IO.Path.Combine(folder, dd.FileAs & ".uoq"))
+        cd.Dirty = False
+        dd = Nothing
+        Return DialogResult.OK
+    End Function
+
     Private Sub FakeSave()
         Dim dd As New Quote_Progress_Bar_Save
         dd.Show()

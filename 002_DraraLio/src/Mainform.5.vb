@@ -33,10 +33,10 @@ Partial Public Class Mainform
     ''' </summary>
     Private Function removeTrailingPeriod(s As String) As String
         While Len(s) > 0
-            If Right(s, 1) <> "." Then
+            If Strings.Right(s, 1) <> "." Then
                 Return s
             End If
-            s = Left(s, Len(s) - 1)
+            s = Strings.Left(s, Len(s) - 1)
         End While
         Return s
     End Function
@@ -197,7 +197,7 @@ Partial Public Class Mainform
         End If
         ' Length 4 limits this to COM0-COM9 and LPT0-LPT9; "COM10" is accepted.
         If basename.Length = 4 AndAlso (basename.StartsWith("COM") Or basename.StartsWith("LPT")) Then
-            If Right(basename, 1) >= "0" And Right(basename, 1) <= "9" Then
+            If Strings.Right(basename, 1) >= "0" And Strings.Right(basename, 1) <= "9" Then
                 Return False
             End If
         End If

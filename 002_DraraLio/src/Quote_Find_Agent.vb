@@ -182,7 +182,7 @@ Public Class Quote_Find_Agent
         While counter <= AgentNameTreeList.Nodes.Count - 1 And go = False
             A1 = UCase(AgentNameTreeList.Nodes(counter).Item(0))
             If Len(A1) > Len(a) Then
-                A1 = Left(A1, Len(a))
+                A1 = Strings.Left(A1, Len(a))
             End If
             If A1 >= a Then
                 go = True
@@ -229,7 +229,7 @@ Public Class Quote_Find_Agent
         While counter <= ClientNameTreeList.Nodes.Count - 1 And go = False
             A1 = UCase(ClientNameTreeList.Nodes(counter).Item(0))
             If Len(A1) > Len(a) Then
-                A1 = Left(A1, Len(a))
+                A1 = Strings.Left(A1, Len(a))
             End If
             If A1 >= a Then
                 go = True

@@ -12,7 +12,7 @@ Partial Public Class Quote_Inputs_Universal
     ''' previous failure remain. Error_None returns before the label is touched.
     ''' </summary>
     Private Sub UpdateErrorMessage(ByVal cs As Short, ByVal code As DrariNoRateEngine.ErrorCodeEnum)
-        If code = Error_None Then Exit Sub
+        If code = ErrorCodeEnum.Error_None Then Exit Sub
 
         ' Yellow is the default for every code. Error_SD_NhfMdb_100 overrides it below, so that
         ' override has to stay after this line.

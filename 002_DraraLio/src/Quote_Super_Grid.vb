@@ -61,7 +61,7 @@ Partial Public Class Quote_Super_Grid
             'for each combination
             For loopAge = 35 To 79
                 For loopUnits = 50 To 500 Step 50
-                    For loopBenefit = Enums.Benefit.Years2 To Enums.Benefit.LifeTime
+                    For loopBenefit = Enums.Benefit.Years2 To Enums.Benefit.Unlimited
                         For loopElim = Enums.Elim.Days0 To Enums.Elim.Days365
                             'RESTORE USER INPUTS
                             i.Copy(orig_i)
