@@ -301,11 +301,11 @@ Partial Public Class Mainform
 
     ''' <summary>
     ''' Returns True when the folder must not hold quotes. An empty location returns False so
-    ''' the caller falls back to the My Documents subfolder. The text is lowercased and trimmed
-    ''' before any test.
+    ''' the caller falls back to the My Documents subfolder. The text is trimmed
+    ''' before any test; the special folders are compared case-insensitively.
     ''' </summary>
     Private Function thisIsABadFolderForQuotes(ByVal loc As String) As Boolean
-        loc = Trim(loc.ToLower())
+        loc = Trim(loc)
 
         If loc = "" Then
             Return False
@@ -360,7 +360,9 @@ Partial Public Class Mainform
         If pathsAreEqual(System.Environment.GetFolderPath(System.Environment.SpecialFolder.System), loc) Then Return True
         If pathsAreEqual(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Templates), loc) Then Return True
         ' This is the root of the drive that holds the System folder.
-        If pathsAreEqual(System.IO.Path.GetPathRoot(System.Environment.GetFolderPath(System.Environment.SpecialFolder.System)), loc) Then Return True
+        ' Mono has no System folder on Linux (an empty path), so there is no drive root to compare.
+        Dim systemFolder As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.System)
+        If systemFolder <> "" AndAlso pathsAreEqual(System.IO.Path.GetPathRoot(systemFolder), loc) Then Return True
         If pathsAreEqual(Environ("windir"), loc) Then Return True
         If pathsAreEqual(Environ("SystemRoot"), loc) Then Return True
 

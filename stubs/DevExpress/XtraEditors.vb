@@ -169,6 +169,7 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             props = CreateProperties()
             props.Owner = Me
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
         End Sub
 
         Friend Overridable Function CreateProperties() As RepositoryItemTextEdit
@@ -310,8 +311,15 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
+        ' The value is the selected item: clearing and refilling the list keeps it, and the event
+        ' is raised only when another value is selected.
+        Private lastValue As Object
+
         Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
-            If Not props.IsLoading Then MyBase.OnSelectedIndexChanged(e)
+            If props.IsLoading OrElse SelectedIndex < 0 Then Exit Sub
+            If Object.Equals(SelectedItem, lastValue) Then Exit Sub
+            lastValue = SelectedItem
+            MyBase.OnSelectedIndexChanged(e)
         End Sub
     End Class
 

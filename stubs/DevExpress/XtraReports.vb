@@ -84,18 +84,10 @@ Namespace DevExpress.XtraReports.UI
     Public Class XRControlCollection
         Implements IEnumerable
 
-        Private ReadOnly owner As XRControl
         Friend ReadOnly Items As New List(Of XRControl)
 
-        Friend Sub New(ByVal owner As XRControl)
-            Me.owner = owner
-        End Sub
-
         Public Sub AddRange(ByVal controls() As XRControl)
-            For Each control As XRControl In controls
-                control.Parent = owner
-                Items.Add(control)
-            Next
+            Items.AddRange(controls)
         End Sub
 
         Default Public ReadOnly Property Item(ByVal name As String) As XRControl
@@ -115,22 +107,14 @@ Namespace DevExpress.XtraReports.UI
     Public Class BandCollection
         Implements IEnumerable
 
-        Private ReadOnly owner As XtraReport
         Friend ReadOnly Items As New List(Of Band)
 
-        Friend Sub New(ByVal owner As XtraReport)
-            Me.owner = owner
-        End Sub
-
         Public Sub Add(ByVal band As Band)
-            band.Parent = owner
             Items.Add(band)
         End Sub
 
         Public Sub AddRange(ByVal bands() As Band)
-            For Each band As Band In bands
-                Add(band)
-            Next
+            Items.AddRange(bands)
         End Sub
 
         Default Public ReadOnly Property Item(ByVal name As String) As Band
@@ -153,15 +137,10 @@ Namespace DevExpress.XtraReports.UI
         Inherits Component
         Implements IEnumerable
 
-        Friend Parent As XRControl
         Friend X As Single
         Friend Y As Single
         Friend W As Single
         Friend H As Single
-
-        Public Sub New()
-            Controls = New XRControlCollection(Me)
-        End Sub
 
         Public Property Name As String = ""
         Public Property Text As String = ""
@@ -178,7 +157,7 @@ Namespace DevExpress.XtraReports.UI
         Public Property TextAlignment As TextAlignment
         Public Property Padding As PaddingInfo
         Public ReadOnly Property ParentStyleUsing As New StyleUsing
-        Public ReadOnly Property Controls As XRControlCollection
+        Public ReadOnly Property Controls As New XRControlCollection
         Public ReadOnly Property DataBindings As New XRBindingCollection
 
         Public Property LocationFloat As PointFloat
@@ -381,11 +360,7 @@ Namespace DevExpress.XtraReports.UI
         Inherits Band
         Implements ISupportInitialize
 
-        Public Sub New()
-            Bands = New BandCollection(Me)
-        End Sub
-
-        Public ReadOnly Property Bands As BandCollection
+        Public ReadOnly Property Bands As New BandCollection
         Public Property DataSource As Object
         Public Property DataMember As String = ""
         Public Property DetailPrintCountOnEmptyDataSource As Integer = 1

@@ -821,6 +821,11 @@ Namespace DevExpress.XtraTreeList
         Public Sub ExpandAll()
         End Sub
 
+        Protected Overrides Sub OnTabStopChanged(ByVal e As EventArgs)
+            MyBase.OnTabStopChanged(e)
+            grid.TabStop = TabStop
+        End Sub
+
         Public Overrides Sub Refresh()
             RefreshValues()
             MyBase.Refresh()
