@@ -459,12 +459,13 @@ Namespace DevExpress.XtraTreeList
                 ElseIf TypeOf value Is DataView Then
                     source = CType(value, DataView)
                 End If
+                Dim oldOrder As New List(Of TreeListNode)(Nodes.List)
                 Nodes.List.Clear()
                 Selection.List.Clear()
                 If source IsNot Nothing Then AddHandler source.ListChanged, AddressOf SourceChanged
                 SyncWithSource()
                 RebuildRows()
-                ShowFocus()
+                RepairFocus(oldOrder)
             End Set
         End Property
 
@@ -1089,6 +1090,17 @@ Namespace DevExpress.XtraTreeList
             Else
                 action()
             End If
+        End Sub
+
+        ' Mono's DataGridView can fail to clear its selection when it is disposed after selected
+        ' rows were removed; the rows are cleared first.
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing Then
+                updating += 1
+                grid.ClearSelection()
+                grid.Rows.Clear()
+            End If
+            MyBase.Dispose(disposing)
         End Sub
     End Class
 
