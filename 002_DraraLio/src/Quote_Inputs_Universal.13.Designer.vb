@@ -455,7 +455,7 @@ Partial Class Quote_Inputs_Universal
         Me.tCashBenefitLabel.ForeColor = System.Drawing.Color.MidnightBlue
         Me.tCashBenefitLabel.Location = New System.Drawing.Point(101, 98)
         Me.tCashBenefitLabel.Name = "tCashBenefitLabel"
-        Me.tCashBenefitLabel.Size = New System.Drawing.Size(76, 13)
+        Me.tCashBenefitLabel.Size = New System.Drawing.Size(76, 17)
         Me.tCashBenefitLabel.TabIndex = 259
         Me.tCashBenefitLabel.Text = "$8,888,888"
         Me.tCashBenefitLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -464,7 +464,7 @@ Partial Class Quote_Inputs_Universal
         Me.cCashBenefitLabel.ForeColor = System.Drawing.Color.MidnightBlue
         Me.cCashBenefitLabel.Location = New System.Drawing.Point(101, 62)
         Me.cCashBenefitLabel.Name = "cCashBenefitLabel"
-        Me.cCashBenefitLabel.Size = New System.Drawing.Size(76, 13)
+        Me.cCashBenefitLabel.Size = New System.Drawing.Size(76, 17)
         Me.cCashBenefitLabel.TabIndex = 258
         Me.cCashBenefitLabel.Text = "$8,888,888"
         Me.cCashBenefitLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -491,7 +491,7 @@ Partial Class Quote_Inputs_Universal
         Me.sCashBenefitLabel.ForeColor = System.Drawing.Color.MidnightBlue
         Me.sCashBenefitLabel.Location = New System.Drawing.Point(101, 78)
         Me.sCashBenefitLabel.Name = "sCashBenefitLabel"
-        Me.sCashBenefitLabel.Size = New System.Drawing.Size(76, 13)
+        Me.sCashBenefitLabel.Size = New System.Drawing.Size(76, 17)
         Me.sCashBenefitLabel.TabIndex = 257
         Me.sCashBenefitLabel.Text = "$8,888,888"
         Me.sCashBenefitLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -509,7 +509,7 @@ Partial Class Quote_Inputs_Universal
         Me.tPolicyMaxLabel.ForeColor = System.Drawing.Color.MidnightBlue
         Me.tPolicyMaxLabel.Location = New System.Drawing.Point(1, 98)
         Me.tPolicyMaxLabel.Name = "tPolicyMaxLabel"
-        Me.tPolicyMaxLabel.Size = New System.Drawing.Size(76, 13)
+        Me.tPolicyMaxLabel.Size = New System.Drawing.Size(76, 17)
         Me.tPolicyMaxLabel.TabIndex = 253
         Me.tPolicyMaxLabel.Text = "$8,888,888"
         Me.tPolicyMaxLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -518,7 +518,7 @@ Partial Class Quote_Inputs_Universal
         Me.cPolicyMaxLabel.ForeColor = System.Drawing.Color.MidnightBlue
         Me.cPolicyMaxLabel.Location = New System.Drawing.Point(1, 62)
         Me.cPolicyMaxLabel.Name = "cPolicyMaxLabel"
-        Me.cPolicyMaxLabel.Size = New System.Drawing.Size(76, 13)
+        Me.cPolicyMaxLabel.Size = New System.Drawing.Size(76, 17)
         Me.cPolicyMaxLabel.TabIndex = 252
         Me.cPolicyMaxLabel.Text = "$8,888,888"
         Me.cPolicyMaxLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight

@@ -18,7 +18,7 @@ Partial Class Quote_Inputs_Universal
         Me.sPolicyMaxLabel.ForeColor = System.Drawing.Color.MidnightBlue
         Me.sPolicyMaxLabel.Location = New System.Drawing.Point(1, 78)
         Me.sPolicyMaxLabel.Name = "sPolicyMaxLabel"
-        Me.sPolicyMaxLabel.Size = New System.Drawing.Size(76, 13)
+        Me.sPolicyMaxLabel.Size = New System.Drawing.Size(76, 17)
         Me.sPolicyMaxLabel.TabIndex = 252
         Me.sPolicyMaxLabel.Text = "$8,888,888"
         Me.sPolicyMaxLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
