@@ -709,7 +709,9 @@ Partial Public Class Mainform
         System.IO.Directory.CreateDirectory(folder)
         FakeSave()
         SaveDocument(System.IO.Path.Combine(folder, dd.FileAs & ".uoq"))
+        ' The quote on screen is saved too, so it is the editor's new baseline as well.
         cd.Dirty = False
+        Quote_Inputs_Universal1.ChangedSinceLoaded = False
         dd = Nothing
         Return DialogResult.OK
     End Function

@@ -35,6 +35,7 @@ Public Class Quote_Save_Client
         If AgentNameTreeList.Nodes.Count = 0 Then
             SelectExistingAgent.PageVisible = False
             AgentTabControl.SelectedTabPage = CreateNewAgent
+            aFullName.Text = l_InitialAgentFullname
         Else
             If l_InitialAgentFileAs = "" Then
                 AgentTabControl.SelectedTabPage = SelectExistingAgent

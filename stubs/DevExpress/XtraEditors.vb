@@ -153,8 +153,9 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    ' Text editor. EditValue is the committed value; every change of it, by typing or by code,
-    ' raises EditValueChanging (cancellable) then EditValueChanged - only when it really changes.
+    ' Text editor. EditValue is the committed value; every change of it raises EditValueChanged,
+    ' and a change the user makes (typing, pasting) first raises EditValueChanging (cancellable);
+    ' a change by code (Text, EditValue) does not - only when it really changes.
     Public Class TextEdit
         Inherits TextBox
 
@@ -162,6 +163,7 @@ Namespace DevExpress.XtraEditors
         Private value As Object = ""
         Private changeCount As Integer
         Private quiet As Integer
+        Private byCode As Integer
 
         Public Event EditValueChanging(ByVal sender As Object, ByVal e As ChangingEventArgs)
         Public Event EditValueChanged As EventHandler
@@ -189,7 +191,21 @@ Namespace DevExpress.XtraEditors
                 Return value
             End Get
             Set(ByVal newValue As Object)
-                ChangeValue(newValue)
+                ChangeValue(newValue, False)
+            End Set
+        End Property
+
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(ByVal s As String)
+                byCode += 1
+                Try
+                    MyBase.Text = s
+                Finally
+                    byCode -= 1
+                End Try
             End Set
         End Property
 
@@ -200,24 +216,26 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
             MyBase.OnTextChanged(e)
-            If quiet = 0 AndAlso Text <> Display(value) Then ChangeValue(Text)
+            If quiet = 0 AndAlso Text <> Display(value) Then ChangeValue(Text, byCode = 0)
         End Sub
 
-        Private Sub ChangeValue(ByVal newValue As Object)
+        Private Sub ChangeValue(ByVal newValue As Object, ByVal byUser As Boolean)
             Dim old As Object = value
             If Object.Equals(old, newValue) Then Return
             If props.IsLoading Then
                 Commit(newValue)
                 Return
             End If
-            Dim stamp As Integer = changeCount
-            Dim args As New ChangingEventArgs(old, newValue)
-            RaiseEvent EditValueChanging(Me, args)
-            ' The handler set another value itself: that one stays.
-            If changeCount <> stamp Then Return
-            If args.Cancel Then
-                ShowText(Display(old))
-                Return
+            If byUser Then
+                Dim stamp As Integer = changeCount
+                Dim args As New ChangingEventArgs(old, newValue)
+                RaiseEvent EditValueChanging(Me, args)
+                ' The handler set another value itself: that one stays.
+                If changeCount <> stamp Then Return
+                If args.Cancel Then
+                    ShowText(Display(old))
+                    Return
+                End If
             End If
             Commit(newValue)
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
