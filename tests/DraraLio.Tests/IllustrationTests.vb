@@ -1,0 +1,189 @@
+''' <summary>
+''' Illustrations: the selected quotes printed, previewed, saved as PDF or mailed as PDF, each
+''' worked from the main window as the start creates it, through its menu or tool bar, answering
+''' the print dialog, the progress form and the file dialog through their controls.
+''' </summary>
+Public Class IllustrationTests
+
+    Private Shared ReadOnly Work As String = IO.Path.Combine(IO.Path.GetTempPath(), "DraraLio.Tests", "Illustrations")
+
+    ''' <summary>
+    ''' Answers the modal dialogs in the order they show, one answer each. A dialog shown with no
+    ''' answer left (or left open by its answer) is closed, so no test can hang; Dispose then
+    ''' fails the test.
+    ''' </summary>
+    Private Class Answers
+        Implements IDisposable
+
+        Private ReadOnly pending As New Queue(Of Action(Of Form))
+        Private ReadOnly tm As New Timer With {.Interval = 50}
+        Private lastAnswered As Form
+        Private ticksOpen As Integer
+        Private unexpected As String = ""
+        Private failure As Exception
+
+        Public Sub New(ParamArray answers() As Action(Of Form))
+            For Each a In answers
+                pending.Enqueue(a)
+            Next
+            AddHandler tm.Tick, AddressOf Tick
+            tm.Start()
+        End Sub
+
+        Private Sub Tick(sender As Object, e As EventArgs)
+            Dim dialog As Form = Nothing
+            For Each f As Form In Application.OpenForms
+                If f.Modal AndAlso f.Visible Then dialog = f
+            Next
+            If dialog Is Nothing Then Return
+            If dialog Is lastAnswered Then
+                ticksOpen += 1
+                If ticksOpen < 60 Then Return
+            ElseIf pending.Count > 0 Then
+                lastAnswered = dialog
+                ticksOpen = 0
+                Try
+                    pending.Dequeue()(dialog)
+                Catch ex As Exception
+                    If failure Is Nothing Then failure = ex
+                    dialog.Close()
+                End Try
+                Return
+            End If
+            unexpected &= "[" & dialog.Text & "] "
+            dialog.DialogResult = DialogResult.Cancel
+            dialog.Close()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            tm.Stop()
+            tm.Dispose()
+            If failure IsNot Nothing Then Throw New Exception("A dialog's answer failed", failure)
+            Assert.Equal("", unexpected)
+            Assert.Equal(0, pending.Count)
+        End Sub
+    End Class
+
+    ''' <summary>The controls of a form or control, all levels down.</summary>
+    Private Shared Iterator Function All(c As Control) As IEnumerable(Of Control)
+        For Each child As Control In c.Controls
+            Yield child
+            For Each grandchild In All(child)
+                Yield grandchild
+            Next
+        Next
+    End Function
+
+    ''' <summary>Clicks the button of a dialog (or message box) that shows this text.</summary>
+    Private Shared Sub Click(dialog As Control, text As String)
+        Dim b = All(dialog).OfType(Of Button)().First(Function(c) c.Text.Replace("&", "") = text)
+        b.PerformClick()
+    End Sub
+
+    ''' <summary>The strip items (menu entries or tool bar buttons) a bar item shows as.</summary>
+    Private Shared Iterator Function Views(items As ToolStripItemCollection, item As DevExpress.XtraBars.BarItem) As IEnumerable(Of ToolStripItem)
+        For Each it As ToolStripItem In items
+            If it.Tag Is item Then Yield it
+            Dim dd = TryCast(it, ToolStripDropDownItem)
+            If dd IsNot Nothing Then
+                For Each found In Views(dd.DropDownItems, item)
+                    Yield found
+                Next
+            End If
+        Next
+    End Function
+
+    ''' <summary>Clicks the program's menu entry for a bar item, as a user does.</summary>
+    Private Shared Sub Menu(f As Mainform, item As DevExpress.XtraBars.BarItem)
+        Views(f.MainMenuStrip.Items, item).Single().PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Clicks the program's tool bar button for a bar item, as a user does.</summary>
+    Private Shared Sub Toolbar(f As Mainform, item As DevExpress.XtraBars.BarItem)
+        Dim strips = All(f).OfType(Of ToolStrip)().Where(Function(s) Not TypeOf s Is MenuStrip)
+        strips.SelectMany(Function(s) Views(s.Items, item)).Single().PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Closes the main window, answering No to "save changes?".</summary>
+    Private Shared Sub CloseWithoutSaving(f As Mainform)
+        Using New Answers(Sub(d) Click(d, "No"))
+            f.Close()
+            Application.DoEvents()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The text of a PDF the stand-in writes: the strings its content streams show, one line
+    ''' each, pages in order.
+    ''' </summary>
+    Private Shared Function PdfText(pdf As Byte()) As String
+        Dim raw = Text.Encoding.GetEncoding(1252).GetString(pdf)
+        Dim shown = Text.RegularExpressions.Regex.Matches(raw, "\(((?:\\.|[^\\)])*)\) Tj")
+        Return String.Join(vbLf, shown.Cast(Of Text.RegularExpressions.Match)().Select(
+            Function(m) Text.RegularExpressions.Regex.Replace(m.Groups(1).Value, "\\(.)", "$1")))
+    End Function
+
+    Private Shared Function PageCount(pdf As Byte()) As Integer
+        Return Text.RegularExpressions.Regex.Matches(Text.Encoding.ASCII.GetString(pdf), "/Type /Page\b(?!s)").Count
+    End Function
+
+    ''' <summary>
+    ''' The quote panel set as a user sets it: Alabama, one insured aged 50, 3 years, 90 days,
+    ''' 5% compound, $100 a day, home care and assisted living at half of it, Select, annual.
+    ''' </summary>
+    Private Shared Sub EnterAlabamaQuote(f As Mainform)
+        Dim qiu = f.Quote_Inputs_Universal1
+        qiu.State.Text = "Alabama"
+        qiu.Married.Text = "Single"
+        qiu.cAge.Text = "50"
+        qiu.cBenefitYears3.Checked = True
+        qiu.cElimDays90.Checked = True
+        qiu.cInflationCompound5.Checked = True
+        qiu.cNhf.Text = "$100"
+        qiu.cHhc.SelectedIndex = 0
+        qiu.cAlf.SelectedIndex = 0
+        qiu.cRateclassClassSelect.Checked = True
+        qiu.cModeAnnual.Checked = True
+        Assert.Contains("923.06", qiu.cPremium.Text)
+    End Sub
+
+    Public Sub New()
+        If IO.Directory.Exists(Work) Then IO.Directory.Delete(Work, True)
+        IO.Directory.CreateDirectory(Work)
+    End Sub
+
+    <Fact>
+    Public Sub SavePdfWritesTheCoverAndTheQuoteWithItsPremium()
+        Dim pdf = IO.Path.Combine(Work, "Smith quote.pdf")
+        Using f = MainFormTests.StartMainform()
+            f.cFullName.Text = "John Smith"
+            EnterAlabamaQuote(f)
+            Dim tab As Integer = -1
+            Using New Answers(
+                Sub(d)
+                    Dim p = CType(d, Quote_Print_Dialog)
+                    tab = p.XtraTabControl1.SelectedTabPageIndex
+                    p.showCoverPage.Checked = True
+                    p.OkButton.PerformClick()
+                End Sub,
+                Sub(d)
+                    Dim name = All(d).OfType(Of ComboBox)().First(Function(c) c.Text = "DraraLio.pdf")
+                    name.Text = pdf
+                    Click(d, "Save")
+                End Sub)
+                Toolbar(f, f.biPdfFile)
+            End Using
+            Assert.Equal(Quote_Print_Dialog.PrintModeEnum.SaveAPdfFile, CType(tab, Quote_Print_Dialog.PrintModeEnum))
+            CloseWithoutSaving(f)
+        End Using
+        Dim bytes = IO.File.ReadAllBytes(pdf)
+        Dim text = PdfText(bytes)
+        Assert.Equal(2, PageCount(bytes))
+        Assert.Contains("Prepared for", text)
+        Assert.Contains("John Smith", text)
+        Assert.Matches("Your Annual Premium +923\.06", text)
+    End Sub
+
+End Class
