@@ -486,7 +486,7 @@ Partial Class Mainform
         Me.SelectAllQuotes.ForeColor = System.Drawing.Color.Blue
         Me.SelectAllQuotes.Location = New System.Drawing.Point(72, 2)
         Me.SelectAllQuotes.Name = "SelectAllQuotes"
-        Me.SelectAllQuotes.Size = New System.Drawing.Size(51, 13)
+        Me.SelectAllQuotes.Size = New System.Drawing.Size(51, 14)
         Me.SelectAllQuotes.TabIndex = 0
         Me.SelectAllQuotes.Text = "Select All"
         '
@@ -498,7 +498,7 @@ Partial Class Mainform
         Me.SelectOneQuote.ForeColor = System.Drawing.Color.Blue
         Me.SelectOneQuote.Location = New System.Drawing.Point(128, 2)
         Me.SelectOneQuote.Name = "SelectOneQuote"
-        Me.SelectOneQuote.Size = New System.Drawing.Size(65, 13)
+        Me.SelectOneQuote.Size = New System.Drawing.Size(65, 14)
         Me.SelectOneQuote.TabIndex = 0
         Me.SelectOneQuote.Text = "Select None"
         '

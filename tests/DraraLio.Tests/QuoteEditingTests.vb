@@ -33,7 +33,7 @@ Public Class QuoteEditingTests
     ''' Answers the next dialog with the given title once it shows (a modal dialog runs its own
     ''' loop, so a timer does it). A dialog still open after ten seconds is closed, so no test hangs.
     ''' </summary>
-    Private Shared Sub Answer(ByVal title As String, ByVal reply As Action(Of Form))
+    Private Shared Function Answer(ByVal title As String, ByVal reply As Action(Of Form)) As Timer
         Dim t As New Timer With {.Interval = 100}
         Dim ticks As Integer = 0
         AddHandler t.Tick, Sub()
@@ -53,7 +53,8 @@ Public Class QuoteEditingTests
                                End If
                            End Sub
         t.Start()
-    End Sub
+        Return t
+    End Function
 
     Private Shared Sub Click(ByVal d As Control, ByVal caption As String)
         For Each c As Control In d.Controls
@@ -64,6 +65,91 @@ Public Class QuoteEditingTests
             Click(c, caption)
         Next
     End Sub
+
+    ' ---- the user's mouse: button events sent through the X server to the control's window ----
+
+    Private Declare Function XOpenDisplay Lib "libX11" (ByVal name As IntPtr) As IntPtr
+    Private Declare Function XSendEvent Lib "libX11" (ByVal display As IntPtr, ByVal window As IntPtr, ByVal propagate As Boolean, ByVal mask As IntPtr, ByVal xevent As IntPtr) As Integer
+    Private Declare Function XSync Lib "libX11" (ByVal display As IntPtr, ByVal discard As Boolean) As Integer
+
+    Private Shared display As IntPtr
+    ' The X server time of the events: a press and its release are 10 ms apart, two clicks a
+    ' second apart unless they make a double click.
+    Private Shared eventTime As Long = 1000000
+
+    Private Shared Sub SendButton(ByVal c As Control, ByVal x As Integer, ByVal y As Integer, ByVal press As Boolean)
+        If display = IntPtr.Zero Then display = XOpenDisplay(IntPtr.Zero)
+        Dim screen As Drawing.Point = c.PointToScreen(New Drawing.Point(x, y))
+        Dim xevent As IntPtr = Runtime.InteropServices.Marshal.AllocHGlobal(192)
+        Try
+            For i As Integer = 0 To 191 Step 8
+                Runtime.InteropServices.Marshal.WriteInt64(xevent, i, 0)
+            Next
+            eventTime += 10
+            ' XButtonEvent: type, serial, send_event, display, window, root, subwindow, time,
+            ' x, y, x_root, y_root, state, button, same_screen
+            Runtime.InteropServices.Marshal.WriteInt32(xevent, 0, If(press, 4, 5))
+            Runtime.InteropServices.Marshal.WriteInt32(xevent, 16, 1)
+            Runtime.InteropServices.Marshal.WriteIntPtr(xevent, 24, display)
+            Runtime.InteropServices.Marshal.WriteIntPtr(xevent, 32, c.Handle)
+            Runtime.InteropServices.Marshal.WriteInt64(xevent, 56, eventTime)
+            Runtime.InteropServices.Marshal.WriteInt32(xevent, 64, x)
+            Runtime.InteropServices.Marshal.WriteInt32(xevent, 68, y)
+            Runtime.InteropServices.Marshal.WriteInt32(xevent, 72, screen.X)
+            Runtime.InteropServices.Marshal.WriteInt32(xevent, 76, screen.Y)
+            Runtime.InteropServices.Marshal.WriteInt32(xevent, 80, If(press, 0, &H100))
+            Runtime.InteropServices.Marshal.WriteInt32(xevent, 84, 1)
+            Runtime.InteropServices.Marshal.WriteInt32(xevent, 88, 1)
+            XSendEvent(display, c.Handle, False, IntPtr.Zero, xevent)
+            XSync(display, False)
+        Finally
+            Runtime.InteropServices.Marshal.FreeHGlobal(xevent)
+        End Try
+        For i As Integer = 1 To 5
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A left click on the control, at its middle or at (x, y).
+    ''' </summary>
+    Private Shared Sub UserClick(ByVal c As Control, Optional ByVal x As Integer = -1, Optional ByVal y As Integer = -1)
+        If x < 0 Then x = c.Width \ 2
+        If y < 0 Then y = c.Height \ 2
+        eventTime += 1000
+        SendButton(c, x, y, True)
+        SendButton(c, x, y, False)
+    End Sub
+
+    Private Shared Sub UserDoubleClick(ByVal c As Control)
+        eventTime += 1000
+        For i As Integer = 1 To 2
+            SendButton(c, c.Width \ 2, c.Height \ 2, True)
+            SendButton(c, c.Width \ 2, c.Height \ 2, False)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A click on the Description of a row of the quote list.
+    ''' </summary>
+    Private Shared Sub ClickQuote(ByVal f As Mainform, ByVal row As Integer)
+        Dim grid As DataGridView = QuoteGrid(f)
+        Dim cell As Drawing.Rectangle = grid.GetCellDisplayRectangle(1, row, False)
+        UserClick(grid, cell.X + 5, cell.Y + cell.Height \ 2)
+    End Sub
+
+    Private Shared Function QuoteGrid(ByVal f As Mainform) As DataGridView
+        Return f.tlQuotes.Controls.OfType(Of DataGridView)().Single()
+    End Function
+
+    ''' <summary>
+    ''' The client document the window edits (what a save writes).
+    ''' </summary>
+    Private Shared Function Document(ByVal f As Mainform) As ClientDocument
+        Return CType(GetType(Mainform).GetField("cd", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), ClientDocument)
+    End Function
+
 
     <Fact>
     Public Sub PricingAQuoteShowsThePremiumsAndMarksARefusedCombination()
@@ -102,6 +188,62 @@ Public Class QuoteEditingTests
             Assert.Equal("", qiu.ErrorLabel.Text)
             Assert.NotEqual(Drawing.Color.Yellow, qiu.cElimDays30.BackColor)
             Assert.Contains("137.58", qiu.cPremium.Text)
+        Finally
+            Finish(f)
+        End Try
+    End Sub
+
+
+    <Fact>
+    Public Sub QuotesOfAClientAreAddedSwitchedRenamedSelectedAndDeleted()
+        Dim f = Start()
+        Try
+            Dim qiu = f.Quote_Inputs_Universal1
+            qiu.cAge.Text = "70"
+            ' Add/Copy Current: a copy of the quote on screen, focused.
+            UserClick(f.sbQuoteAdd)
+            Assert.Equal(2, f.tlQuotes.Nodes.Count)
+            Assert.Equal("Quote 002", f.tlQuotes.FocusedNode(1))
+            Assert.Equal("70", qiu.cAge.Text)
+
+            ' Another quote picked: the edits of the one left are kept, the picked one is loaded.
+            qiu.cAge.Text = "55"
+            ClickQuote(f, 0)
+            Assert.Equal("Quote 001", f.tlQuotes.FocusedNode(1))
+            Assert.Equal("70", qiu.cAge.Text)
+            ClickQuote(f, 1)
+            Assert.Equal("55", qiu.cAge.Text)
+
+            ' A click on the focused quote's Description edits it; leaving the cell renames it.
+            ClickQuote(f, 1)
+            QuoteGrid(f).EditingControl.Text = "Cheaper"
+            ClickQuote(f, 0)
+            Assert.Equal("Cheaper", Document(f).Quotes(1).Description)
+
+            UserClick(f.SelectAllQuotes)
+            Assert.Equal(2, f.tlQuotes.Selection.Count)
+            UserClick(f.SelectOneQuote)
+            Assert.Equal(1, f.tlQuotes.Selection.Count)
+
+            ' Delete, after the question, removes the selected quote and loads the one left.
+            Answer("Are you sure?", Sub(d) Click(d, "OK"))
+            UserClick(f.sbQuoteDelete)
+            Assert.Equal(1, f.tlQuotes.Nodes.Count)
+            Assert.Equal("Cheaper", f.tlQuotes.FocusedNode(1))
+            Assert.Equal(1, Document(f).Quotes.Count)
+            Assert.Equal("Cheaper", Document(f).Quotes(0).Description)
+            Assert.Equal("55", qiu.cAge.Text)
+
+            ' The last quote stays, and nothing is asked.
+            Dim asked As Boolean = False
+            Dim question As Timer = Answer("Are you sure?", Sub(d)
+                                                                asked = True
+                                                                Click(d, "Cancel")
+                                                            End Sub)
+            UserClick(f.sbQuoteDelete)
+            question.Stop()
+            Assert.False(asked)
+            Assert.Equal(1, f.tlQuotes.Nodes.Count)
         Finally
             Finish(f)
         End Try
