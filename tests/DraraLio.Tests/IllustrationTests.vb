@@ -1,3 +1,5 @@
+Imports System.Text.RegularExpressions
+
 ''' <summary>
 ''' Illustrations: the selected quotes printed, previewed, saved as PDF or mailed as PDF, each
 ''' worked from the main window as the start creates it, through its menu or tool bar, answering
@@ -120,13 +122,13 @@ Public Class IllustrationTests
     ''' </summary>
     Private Shared Function PdfText(pdf As Byte()) As String
         Dim raw = Text.Encoding.GetEncoding(1252).GetString(pdf)
-        Dim shown = Text.RegularExpressions.Regex.Matches(raw, "\(((?:\\.|[^\\)])*)\) Tj")
-        Return String.Join(vbLf, shown.Cast(Of Text.RegularExpressions.Match)().Select(
-            Function(m) Text.RegularExpressions.Regex.Replace(m.Groups(1).Value, "\\(.)", "$1")))
+        Dim shown = Regex.Matches(raw, "\(((?:\\.|[^\\)])*)\) Tj")
+        Return String.Join(vbLf, shown.Cast(Of Match)().Select(
+            Function(m) Regex.Replace(m.Groups(1).Value, "\\(.)", "$1")))
     End Function
 
     Private Shared Function PageCount(pdf As Byte()) As Integer
-        Return Text.RegularExpressions.Regex.Matches(Text.Encoding.ASCII.GetString(pdf), "/Type /Page\b(?!s)").Count
+        Return Regex.Matches(Text.Encoding.ASCII.GetString(pdf), "/Type /Page\b(?!s)").Count
     End Function
 
     ''' <summary>
@@ -184,6 +186,69 @@ Public Class IllustrationTests
         Assert.Contains("Prepared for", text)
         Assert.Contains("John Smith", text)
         Assert.Matches("Your Annual Premium +923\.06", text)
+    End Sub
+
+    <Fact>
+    Public Sub EmailSendsTheCouplesPdfToTheOutbox()
+        Dim outbox = IO.Path.Combine(Work, "Outbox")
+        Environment.SetEnvironmentVariable("MAPI_OUTBOX", outbox)
+        Try
+            Using f = MainFormTests.StartMainform()
+                f.cFullName.Text = "John Smith"
+                f.sFullName.Text = "Mary"
+                Dim qiu = f.Quote_Inputs_Universal1
+                qiu.State.Text = "Georgia"
+                qiu.Married.Text = "Married, Both Insured"
+                qiu.cAge.Text = "60"
+                qiu.sAge.Text = "55"
+                qiu.cModeMonthly.Checked = True
+                Assert.Equal({"39.20", "31.44", "70.64"}, {qiu.cPremium.Text, qiu.sPremium.Text, qiu.tPremium.Text}.Select(Function(t) t.Substring(t.Length - 5)))
+                Using New Answers(
+                    Sub(d)
+                        Dim p = CType(d, Quote_Print_Dialog)
+                        Assert.Equal(Quote_Print_Dialog.PrintModeEnum.EmailAPdfFile, CType(p.XtraTabControl1.SelectedTabPageIndex, Quote_Print_Dialog.PrintModeEnum))
+                        p.OkButton.PerformClick()
+                    End Sub)
+                    Menu(f, f.miMailRecipient)
+                End Using
+                CloseWithoutSaving(f)
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("MAPI_OUTBOX", Nothing)
+        End Try
+        Dim mail = IO.File.ReadAllText(IO.Directory.GetFiles(outbox, "*.eml").Single())
+        Dim attached = Regex.Match(mail, "filename=""DraraLio.pdf""\r?\n\r?\n([A-Za-z0-9+/=\r\n]+)")
+        Assert.True(attached.Success)
+        Dim text = PdfText(Convert.FromBase64String(attached.Groups(1).Value))
+        Assert.Matches("Designed for: +John Smith & Mary Smith", text)
+        Assert.Matches("Plan Design +John: Age 60 +Mary: Age 55", text)
+        Assert.Matches("Your Monthly BSP/PRD Premium +39\.20 +31\.44 +70\.64", text)
+    End Sub
+
+    <Fact>
+    Public Sub PreviewShowsThePagesInAWindow()
+        Dim shown As New List(Of String)
+        Using f = MainFormTests.StartMainform()
+            EnterAlabamaQuote(f)
+            Using New Answers(
+                Sub(d)
+                    Dim p = CType(d, Quote_Print_Dialog)
+                    Assert.Equal(Quote_Print_Dialog.PrintModeEnum.PrintPreview, CType(p.XtraTabControl1.SelectedTabPageIndex, Quote_Print_Dialog.PrintModeEnum))
+                    p.showCoverPage.Checked = True
+                    p.OkButton.PerformClick()
+                End Sub,
+                Sub(d)
+                    Dim page = All(d).OfType(Of Label)().Single(Function(l) l.Text.StartsWith("Page "))
+                    shown.Add(d.Text & ": " & page.Text)
+                    Click(d, "Next >")
+                    shown.Add(page.Text)
+                    d.Close()
+                End Sub)
+                Menu(f, f.miPrintPreview)
+            End Using
+            CloseWithoutSaving(f)
+        End Using
+        Assert.Equal({"Preview - DraraLio: Page 1 of 2", "Page 2 of 2"}, shown)
     End Sub
 
 End Class
