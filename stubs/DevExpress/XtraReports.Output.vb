@@ -46,7 +46,12 @@ Namespace DevExpress.XtraReports.UI
                 printDocument.DocumentName = If(String.IsNullOrEmpty(Name), "Report", Name)
                 AddHandler printDocument.PrintPage,
                     Sub(sender As Object, e As PrintPageEventArgs)
-                        PageDrawing.Draw(e.Graphics, e.MarginBounds, pages(pageIndex), Watermark.Text)
+                        ' Drawn in points (margins come in hundredths of an inch): Mono's printer
+                        ' graphics place text in points whatever the page unit.
+                        e.Graphics.PageUnit = GraphicsUnit.Point
+                        Dim m As Rectangle = e.MarginBounds
+                        Dim bounds As New Rectangle(CInt(m.X * 0.72), CInt(m.Y * 0.72), CInt(m.Width * 0.72), CInt(m.Height * 0.72))
+                        PageDrawing.Draw(e.Graphics, bounds, pages(pageIndex), Watermark.Text)
                         pageIndex += 1
                         e.HasMorePages = pageIndex < pages.Count
                     End Sub

@@ -251,4 +251,38 @@ Public Class IllustrationTests
         Assert.Equal({"Preview - DraraLio: Page 1 of 2", "Page 2 of 2"}, shown)
     End Sub
 
+    ''' <summary>
+    ''' Printed on the default printer, which here (see the README) is a CUPS-PDF queue writing
+    ''' each job into ~/PDF; pdftotext reads the printed page back.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintSendsThePagesToTheDefaultPrinter()
+        Dim printed = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim before = If(IO.Directory.Exists(printed), IO.Directory.GetFiles(printed), {})
+        Using f = MainFormTests.StartMainform()
+            EnterAlabamaQuote(f)
+            Using New Answers(
+                Sub(d)
+                    Dim p = CType(d, Quote_Print_Dialog)
+                    Assert.Equal(Quote_Print_Dialog.PrintModeEnum.PrintQuote, CType(p.XtraTabControl1.SelectedTabPageIndex, Quote_Print_Dialog.PrintModeEnum))
+                    p.OkButton.PerformClick()
+                End Sub)
+                Toolbar(f, f.biPrint)
+            End Using
+            CloseWithoutSaving(f)
+        End Using
+        Dim job As String = Nothing
+        Dim waited = Diagnostics.Stopwatch.StartNew()
+        Do While job Is Nothing AndAlso waited.Elapsed.TotalSeconds < 60
+            Threading.Thread.Sleep(250)
+            If IO.Directory.Exists(printed) Then job = IO.Directory.GetFiles(printed, "*.pdf").Except(before).FirstOrDefault()
+        Loop
+        Assert.NotNull(job)
+        Threading.Thread.Sleep(500)
+        Dim reader = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("pdftotext", "-layout """ & job & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim text = reader.StandardOutput.ReadToEnd()
+        reader.WaitForExit()
+        Assert.Matches("Your Annual Premium +923\.06", text)
+    End Sub
+
 End Class
