@@ -195,7 +195,7 @@ Public Class IllustrationTests
         Try
             Using f = MainFormTests.StartMainform()
                 f.cFullName.Text = "John Smith"
-                f.sFullName.Text = "Mary"
+                f.sFullName.Text = "Mary Smith"
                 Dim qiu = f.Quote_Inputs_Universal1
                 qiu.State.Text = "Georgia"
                 qiu.Married.Text = "Married, Both Insured"

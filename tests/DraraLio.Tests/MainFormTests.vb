@@ -1,6 +1,7 @@
 ''' <summary>
 ''' The main window as the program's start creates it, with the quotes folder of the tests'
-''' config (App.config beside this file), which each test empties first.
+''' config (App.config beside this file), which each test empties first, and a first run's
+''' settings (no DraraLio.xml).
 ''' </summary>
 Public Class MainFormTests
 
@@ -9,6 +10,8 @@ Public Class MainFormTests
     Friend Shared Function StartMainform() As Mainform
         If IO.Directory.Exists(QuotesFolder) Then IO.Directory.Delete(QuotesFolder, True)
         IO.Directory.CreateDirectory(QuotesFolder)
+        Dim settings As String = IO.Path.Combine(Application.UserAppDataPath, "DraraLio.xml")
+        If IO.File.Exists(settings) Then IO.File.Delete(settings)
         Dim f As New Mainform()
         f.Show()
         Application.DoEvents()
