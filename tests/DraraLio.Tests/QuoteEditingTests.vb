@@ -249,4 +249,42 @@ Public Class QuoteEditingTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub NamesAreParsedIntoFilingNamesTitleAndLabelsAndAnUnusableNameIsMarked()
+        Dim f = Start()
+        Try
+            f.cFullName.Focus()
+            f.cFullName.Text = "John Q. Smith"
+            ' The first letter typed for the spouse brings the client's family name with it.
+            f.sFullName.Focus()
+            f.sFullName.SelectedText = "M"
+            Assert.Equal("M Smith", f.sFullName.Text)
+            f.sFullName.SelectedText = "ary"
+            Assert.Equal("Mary Smith", f.sFullName.Text)
+            f.aFullname.Focus()
+            f.aFullname.Text = "Dr. Alice Brown Jr."
+
+            Dim cd = Document(f)
+            Assert.Equal("Smith", cd.ClientInfo.LastName)
+            Assert.Equal("Smith, John Q", cd.ClientInfo.FileAs)
+            Assert.Equal("Smith, Mary", cd.SpouseInfo.FileAs)
+            Assert.Equal("Smith, John Q & Mary", cd.FileAs)
+            Assert.Equal("Brown, Alice", cd.AgentInfo.FileAs)
+            Assert.StartsWith("John Q. Smith & Mary Smith - DraraLio", f.Text)
+            Assert.Equal("John", f.Quote_Inputs_Universal1.cName.Text)
+            Assert.Equal("Mary", f.Quote_Inputs_Universal1.sName.Text)
+
+            ' A name that can't be a file name is marked when the box is left, and unmarked when mended.
+            f.aFullname.Text = "Alice/Brown"
+            f.cFullName.Focus()
+            Assert.Equal("Please enter a valid Agent name.", f.ErrorProvider1.GetError(f.aFullname))
+            f.aFullname.Focus()
+            f.aFullname.Text = "Alice Brown"
+            f.cFullName.Focus()
+            Assert.Equal("", f.ErrorProvider1.GetError(f.aFullname))
+        Finally
+            Finish(f)
+        End Try
+    End Sub
+
 End Class
