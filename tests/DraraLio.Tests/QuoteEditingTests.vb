@@ -15,13 +15,27 @@ Public Class QuoteEditingTests
     End Function
 
     ''' <summary>
-    ''' Closes the window as the user does, answering "No" to the question to save the changes.
+    ''' Closes the window as the user does, answering "No" to the question to save the changes,
+    ''' and forgets the settings it saved.
     ''' </summary>
     Private Shared Sub Finish(ByVal f As Mainform)
-        Answer("Save Current Changes?", Sub(d) Click(d, "No"))
-        f.Close()
-        f.Dispose()
+        CloseWindow(f)
         ForgetSettings()
+    End Sub
+
+    ''' <summary>
+    ''' Closes the window and starts the program again, with the settings it saved.
+    ''' </summary>
+    Private Shared Function Restart(ByVal f As Mainform) As Mainform
+        CloseWindow(f)
+        Return MainFormTests.StartMainform()
+    End Function
+
+    Private Shared Sub CloseWindow(ByVal f As Mainform)
+        Dim question As Timer = Answer("Save Current Changes?", Sub(d) Click(d, "No"))
+        f.Close()
+        question.Stop()
+        f.Dispose()
     End Sub
 
     Private Shared Sub ForgetSettings()
@@ -282,6 +296,65 @@ Public Class QuoteEditingTests
             f.aFullname.Text = "Alice Brown"
             f.cFullName.Focus()
             Assert.Equal("", f.ErrorProvider1.GetError(f.aFullname))
+        Finally
+            Finish(f)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A client file of an agent in the quotes folder: Agent\Client\Client.uoq.
+    ''' </summary>
+    Private Shared Sub MakeClientFile(ByVal agentFileAs As String, ByVal agentName As String, ByVal fileAs As String)
+        Dim folder As String = IO.Path.Combine(MainFormTests.QuotesFolder, agentFileAs, fileAs)
+        IO.Directory.CreateDirectory(folder)
+        Dim doc As New ClientDocument
+        doc.AgentInfo.FullName = agentName
+        Using w As New IO.StreamWriter(IO.Path.Combine(folder, fileAs & ".uoq"))
+            Call New Xml.Serialization.XmlSerializer(GetType(ClientDocument)).Serialize(w, doc)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnAgentIsPickedFromTheQuotesFolder()
+        Dim f = Start()
+        Try
+            MakeClientFile("Adams, Zed", "Zed Adams", "Roe, Rick")
+            MakeClientFile("Brown, Alice", "Alice Brown", "Doe, Jane")
+            MakeClientFile("Brown, Alice", "Alice Brown", "Abel, Ann")
+            Dim agents As Integer = 0
+            Dim clients As Integer = 0
+            ' The user types the agent's first letters and presses OK.
+            Answer("Select Existing Agent - DraraLio", Sub(d)
+                                                           Dim pick = CType(d, Quote_Find_Agent)
+                                                           agents = pick.AgentNameTreeList.Nodes.Count
+                                                           pick.TextEdit1.Text = "br"
+                                                           clients = pick.ClientNameTreeList.Nodes.Count
+                                                           UserClick(pick.SimpleButton1)
+                                                       End Sub)
+            UserClick(f.aFullname.Controls.OfType(Of Button)().Single())
+            Assert.Equal(2, agents)
+            Assert.Equal(2, clients)
+            Assert.Equal("Alice Brown", f.aFullname.Text)
+            Assert.Equal("Brown, Alice", Document(f).AgentInfo.FileAs)
+        Finally
+            Finish(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TheAgentIsRememberedForTheNextClientWhenAsked()
+        Dim f = Start()
+        Try
+            f.aFullname.Text = "Alice Brown"
+            Assert.True(f.RememberAgentCheckbox.Checked)
+            f = Restart(f)
+            Assert.Equal("Alice Brown", f.aFullname.Text)
+            Assert.True(f.RememberAgentCheckbox.Checked)
+
+            f.RememberAgentCheckbox.Checked = False
+            f = Restart(f)
+            Assert.Equal("", f.aFullname.Text)
+            Assert.False(f.RememberAgentCheckbox.Checked)
         Finally
             Finish(f)
         End Try
