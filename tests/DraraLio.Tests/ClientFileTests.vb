@@ -153,4 +153,61 @@ Public Class ClientFileTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub LeavingAChangedClientAsksToSaveIt()
+        Using f = MainFormTests.StartMainform(),
+              answers As New Answers(Sub(d) Click(d, "Cancel"),
+                                     Sub(d) Click(d, "Yes"), Sub(d) Click(d, "Cancel"),
+                                     Sub(d) Click(d, "Yes"), Sub(d) Click(d, "OK"),
+                                     Sub(d) Click(d, "No"))
+            EnterClient(f)
+            ' New, Cancel: the client stays.
+            Menu(f, f.miNew)
+            Assert.Equal("John Smith", f.cFullName.Text)
+            ' Closing, Yes, then Cancel in the save dialog: nothing is written, the window stays.
+            f.Close()
+            Assert.True(f.Visible)
+            Assert.False(IO.Directory.Exists(IO.Path.GetDirectoryName(ClientFile)))
+            ' New, Yes, OK: the client is saved, and a new one starts.
+            Menu(f, f.miNew)
+            Assert.True(IO.File.Exists(ClientFile))
+            Assert.Equal("", f.cFullName.Text)
+            ' A change, then closing and No: the window closes without saving.
+            f.cFullName.Text = "Ann Other"
+            f.Close()
+            Assert.False(f.Visible)
+            answers.AllAnswered()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExitKeepsTheWindowStateAndTheLastStateForTheNextStart()
+        ' Where the program keeps DraraLio.xml: the user's data folder, less its version folder.
+        Dim folder = Application.UserAppDataPath
+        If folder.EndsWith(IO.Path.DirectorySeparatorChar & Application.ProductVersion) Then folder = IO.Path.GetDirectoryName(folder)
+        Dim settings = IO.Path.Combine(folder, "DraraLio.xml")
+        Dim kept As Byte() = Nothing
+        Try
+            Using f = MainFormTests.StartMainform(),
+                  answers As New Answers(Sub(d) Click(d, "No"))
+                kept = IO.File.ReadAllBytes(settings)
+                f.Quote_Inputs_Universal1.State.SelectedIndex = f.Quote_Inputs_Universal1.State.FindStringExact("Texas")
+                f.Location = New Drawing.Point(37, 21)
+                Menu(f, f.miExit)
+                Assert.False(f.Visible)
+                answers.AllAnswered()
+            End Using
+            Dim xml = IO.File.ReadAllText(settings)
+            Assert.Contains("<LastWindowLeft>37</LastWindowLeft>", xml)
+            Assert.Contains("<LastWindowTop>21</LastWindowTop>", xml)
+            Using f As New Mainform()
+                f.Show()
+                Assert.Equal("Texas", f.Quote_Inputs_Universal1.State.Text)
+                f.Close()
+            End Using
+        Finally
+            If kept IsNot Nothing Then IO.File.WriteAllBytes(settings, kept)
+        End Try
+    End Sub
+
 End Class
