@@ -182,10 +182,7 @@ Public Class ClientFileTests
 
     <Fact>
     Public Sub ExitKeepsTheWindowStateAndTheLastStateForTheNextStart()
-        ' Where the program keeps DraraLio.xml: the user's data folder, less its version folder.
-        Dim folder = Application.UserAppDataPath
-        If folder.EndsWith(IO.Path.DirectorySeparatorChar & Application.ProductVersion) Then folder = IO.Path.GetDirectoryName(folder)
-        Dim settings = IO.Path.Combine(folder, "DraraLio.xml")
+        Dim settings = MainFormTests.SettingsFile()
         Dim kept As Byte() = Nothing
         Try
             Using f = MainFormTests.StartMainform(),

@@ -7,11 +7,19 @@ Public Class MainFormTests
 
     Friend Shared ReadOnly QuotesFolder As String = Configuration.ConfigurationManager.AppSettings("DefaultLocationForQuotes")
 
+    ''' <summary>
+    ''' Where the program keeps DraraLio.xml: the user's data folder, less its version folder.
+    ''' </summary>
+    Friend Shared Function SettingsFile() As String
+        Dim folder = Application.UserAppDataPath
+        If folder.EndsWith(IO.Path.DirectorySeparatorChar & Application.ProductVersion) Then folder = IO.Path.GetDirectoryName(folder)
+        Return IO.Path.Combine(folder, "DraraLio.xml")
+    End Function
+
     Friend Shared Function StartMainform() As Mainform
         If IO.Directory.Exists(QuotesFolder) Then IO.Directory.Delete(QuotesFolder, True)
         IO.Directory.CreateDirectory(QuotesFolder)
-        Dim settings As String = IO.Path.Combine(Application.UserAppDataPath, "DraraLio.xml")
-        If IO.File.Exists(settings) Then IO.File.Delete(settings)
+        If IO.File.Exists(SettingsFile()) Then IO.File.Delete(SettingsFile())
         Dim f As New Mainform()
         f.Show()
         Application.DoEvents()

@@ -28,7 +28,10 @@ Public Class QuoteEditingTests
     ''' </summary>
     Private Shared Function Restart(ByVal f As Mainform) As Mainform
         CloseWindow(f)
-        Return MainFormTests.StartMainform()
+        Dim again As New Mainform()
+        again.Show()
+        Application.DoEvents()
+        Return again
     End Function
 
     Private Shared Sub CloseWindow(ByVal f As Mainform)
@@ -39,7 +42,7 @@ Public Class QuoteEditingTests
     End Sub
 
     Private Shared Sub ForgetSettings()
-        Dim settings As String = IO.Path.Combine(Application.UserAppDataPath, "DraraLio.xml")
+        Dim settings As String = MainFormTests.SettingsFile()
         If IO.File.Exists(settings) Then IO.File.Delete(settings)
     End Sub
 
