@@ -108,6 +108,11 @@ Public Class IllustrationTests
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Raises a control's Click or DoubleClick (named here) as the mouse does.</summary>
+    Private Shared Sub Raise(c As Control, eventName As String)
+        GetType(Control).GetMethod("On" & eventName, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Closes the main window, answering No to "save changes?".</summary>
     Private Shared Sub CloseWithoutSaving(f As Mainform)
         Using New Answers(Sub(d) Click(d, "No"))
@@ -283,6 +288,99 @@ Public Class IllustrationTests
         Dim text = reader.StandardOutput.ReadToEnd()
         reader.WaitForExit()
         Assert.Matches("Your Annual Premium +923\.06", text)
+    End Sub
+
+    ''' <summary>
+    ''' Two quotes selected, the print dialog opened for a PDF and switched to the Email tab: the
+    ''' batch is mailed, and Cancel on the progress form while the first quote is built leaves
+    ''' the second one out.
+    ''' </summary>
+    <Fact>
+    Public Sub TheTabChosenSetsTheModeAndCancelStopsTheBatch()
+        Dim outbox = IO.Path.Combine(Work, "Outbox")
+        Environment.SetEnvironmentVariable("MAPI_OUTBOX", outbox)
+        Try
+            Using f = MainFormTests.StartMainform()
+                EnterAlabamaQuote(f)
+                Raise(f.sbQuoteAdd, "Click")
+                Raise(f.SelectAllQuotes, "Click")
+                Assert.Equal(2, f.tlQuotes.Selection.Count)
+                Dim cancelled As Boolean = False
+                Using canceller As New Timer With {.Interval = 50}
+                    AddHandler canceller.Tick,
+                        Sub()
+                            Dim progress = Application.OpenForms.OfType(Of Quote_Progress_Bar)().FirstOrDefault(Function(b) b.Visible)
+                            If progress IsNot Nothing AndAlso progress.statuslabel.Text.StartsWith("Adding") AndAlso Not cancelled Then
+                                cancelled = True
+                                progress.SimpleButton1.PerformClick()
+                            End If
+                        End Sub
+                    canceller.Start()
+                    Using New Answers(
+                        Sub(d)
+                            Dim p = CType(d, Quote_Print_Dialog)
+                            Assert.Equal(Quote_Print_Dialog.PrintModeEnum.SaveAPdfFile, CType(p.XtraTabControl1.SelectedTabPageIndex, Quote_Print_Dialog.PrintModeEnum))
+                            p.XtraTabControl1.SelectedTabPageIndex = Quote_Print_Dialog.PrintModeEnum.EmailAPdfFile
+                            p.OkButton.PerformClick()
+                        End Sub)
+                        Toolbar(f, f.biPdfFile)
+                    End Using
+                End Using
+                Assert.True(cancelled)
+                CloseWithoutSaving(f)
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("MAPI_OUTBOX", Nothing)
+        End Try
+        Dim mail = IO.File.ReadAllText(IO.Directory.GetFiles(outbox, "*.eml").Single())
+        Dim attached = Regex.Match(mail, "filename=""DraraLio.pdf""\r?\n\r?\n([A-Za-z0-9+/=\r\n]+)")
+        Dim pdf = Convert.FromBase64String(attached.Groups(1).Value)
+        Assert.Equal(1, PageCount(pdf))
+        Assert.Contains("Quote 001", PdfText(pdf))
+        Assert.DoesNotContain("Quote 002", PdfText(pdf))
+    End Sub
+
+    ''' <summary>
+    ''' A double-click on the print dialog's header icon opens the hidden options; "Remove Dark
+    ''' Report Banners" is kept for the next start (and cleared again there).
+    ''' </summary>
+    <Fact>
+    Public Sub TheHiddenBannerOptionIsKeptForTheNextStart()
+        Dim shown As New List(Of Boolean)
+        For Each remove In {True, False}
+            Using f = MainFormTests.StartMainform()
+                Using New Answers(
+                    Sub(d) d.BeginInvoke(Sub() Raise(CType(d, Quote_Print_Dialog).PrintPicture, "DoubleClick")),
+                    Sub(d)
+                        Dim o = CType(d, Quote_Hidden_Print_Options)
+                        shown.Add(o.chkRemoveDarkReportBanners.Checked)
+                        o.chkRemoveDarkReportBanners.Checked = remove
+                        Click(o, "OK")
+                    End Sub,
+                    Sub(d) Click(d, "Cancel"))
+                    Toolbar(f, f.biPrint)
+                End Using
+                f.Close()
+            End Using
+        Next
+        Assert.Equal({False, True}, shown)
+    End Sub
+
+    <Fact>
+    Public Sub HelpMailToTheDevelopersGoesToTheOutbox()
+        Dim outbox = IO.Path.Combine(Work, "Outbox")
+        Environment.SetEnvironmentVariable("MAPI_OUTBOX", outbox)
+        Try
+            Using f = MainFormTests.StartMainform()
+                Menu(f, f.BarButtonItem1)
+                f.Close()
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("MAPI_OUTBOX", Nothing)
+        End Try
+        Dim mail = IO.File.ReadAllText(IO.Directory.GetFiles(outbox, "*.eml").Single())
+        Assert.Contains("To: SoftwareDevelopers@quote-support.example" & vbCrLf, mail)
+        Assert.Contains("Subject: DraraLio - Experience and Suggestions v." & Application.ProductVersion & vbCrLf, mail)
     End Sub
 
 End Class
