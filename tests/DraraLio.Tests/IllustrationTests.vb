@@ -348,7 +348,7 @@ Public Class IllustrationTests
     Public Sub TheHiddenBannerOptionIsKeptForTheNextStart()
         Dim shown As New List(Of Boolean)
         For Each remove In {True, False}
-            Using f = MainFormTests.StartMainform()
+            Using f = If(shown.Count = 0, MainFormTests.StartMainform(), MainFormTests.StartAgain())
                 Using New Answers(
                     Sub(d) d.BeginInvoke(Sub() Raise(CType(d, Quote_Print_Dialog).PrintPicture, "DoubleClick")),
                     Sub(d)

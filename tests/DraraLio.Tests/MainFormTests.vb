@@ -20,6 +20,13 @@ Public Class MainFormTests
         If IO.Directory.Exists(QuotesFolder) Then IO.Directory.Delete(QuotesFolder, True)
         IO.Directory.CreateDirectory(QuotesFolder)
         If IO.File.Exists(SettingsFile()) Then IO.File.Delete(SettingsFile())
+        Return StartAgain()
+    End Function
+
+    ''' <summary>
+    ''' The next start, with the settings and quotes the last one left.
+    ''' </summary>
+    Friend Shared Function StartAgain() As Mainform
         Dim f As New Mainform()
         f.Show()
         Application.DoEvents()

@@ -28,10 +28,7 @@ Public Class QuoteEditingTests
     ''' </summary>
     Private Shared Function Restart(ByVal f As Mainform) As Mainform
         CloseWindow(f)
-        Dim again As New Mainform()
-        again.Show()
-        Application.DoEvents()
-        Return again
+        Return MainFormTests.StartAgain()
     End Function
 
     Private Shared Sub CloseWindow(ByVal f As Mainform)
