@@ -6,6 +6,7 @@ Imports System.Text.RegularExpressions
 ''' the print dialog, the progress form and the file dialog through their controls.
 ''' </summary>
 Public Class IllustrationTests
+    Implements IDisposable
 
     Private Shared ReadOnly Work As String = IO.Path.Combine(IO.Path.GetTempPath(), "DraraLio.Tests", "Illustrations")
 
@@ -156,9 +157,19 @@ Public Class IllustrationTests
         Assert.Contains("923.06", qiu.cPremium.Text)
     End Sub
 
+    ''' <summary>The program's settings (DraraLio.xml), put back after each test: closing the main
+    ''' window saves them, with the state of its first quote as the next start's state.</summary>
+    Private ReadOnly settingsFile As String = IO.Path.Combine(Application.UserAppDataPath, "DraraLio.xml")
+    Private ReadOnly settings As Byte()
+
     Public Sub New()
         If IO.Directory.Exists(Work) Then IO.Directory.Delete(Work, True)
         IO.Directory.CreateDirectory(Work)
+        If IO.File.Exists(settingsFile) Then settings = IO.File.ReadAllBytes(settingsFile)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If settings Is Nothing Then IO.File.Delete(settingsFile) Else IO.File.WriteAllBytes(settingsFile, settings)
     End Sub
 
     <Fact>
