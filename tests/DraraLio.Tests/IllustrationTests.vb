@@ -139,7 +139,8 @@ Public Class IllustrationTests
 
     ''' <summary>
     ''' The quote panel set as a user sets it: Alabama, one insured aged 50, 3 years, 90 days,
-    ''' 5% compound, $100 a day, home care and assisted living at half of it, Select, annual.
+    ''' 5% compound, $100 a day, home care and assisted living at half of it, Select, annual, in
+    ''' the product the panel offers (Assured Solutions).
     ''' </summary>
     Private Shared Sub EnterAlabamaQuote(f As Mainform)
         Dim qiu = f.Quote_Inputs_Universal1
