@@ -20,13 +20,10 @@ Public Class Quote_Debug_Dump_Core_Rates
         Me.DebugCoreRatesGrid.Cursor = Cursors.WaitCursor
         Me.SimpleButton1.Enabled = False
 
-        ' Build path for Excel input file
-        WorkingDirectory = Environ("TEMP")
-        WorkingDirectory = Trim(WorkingDirectory)
-        ' Guarantees one separator, e.g. TEMP C:\Temp becomes C:\Temp\.
-        If Not WorkingDirectory.EndsWith("\") Then WorkingDirectory = WorkingDirectory & "\"
+        ' Build path for Excel input file in the temp folder
+        WorkingDirectory = System.IO.Path.GetTempPath()
         ' Add file name to to path with version number
-        WorkingDirectory = WorkingDirectory & "DrariNo Core Rates - Version " & Application.ProductVersion & ".xls"
+        WorkingDirectory = System.IO.Path.Combine(WorkingDirectory, "DrariNo Core Rates - Version " & Application.ProductVersion & ".xls")
 
         Try
             DebugCoreRatesGrid.ExportToXls(WorkingDirectory)

@@ -136,11 +136,8 @@ Partial Public Class Quote_Super_Grid
         Me.SimpleButton1.Enabled = False
 
         'where to save this?
-        filename = Trim(Environ("TEMP"))
-        ' TEMP may or may not end with a backslash.
-        If Not filename.EndsWith("\") Then filename &= "\"
         ' The fixed name means each export overwrites the previous file.
-        filename &= "DrariNo Grid.xls"
+        filename = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "DrariNo Grid.xls")
         Try
             Me.PivotGridControl1.ExportToXls(filename)
             ' The file name contains a space, so the path is quoted before it goes to the shell.
