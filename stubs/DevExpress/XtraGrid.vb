@@ -327,6 +327,11 @@ Namespace DevExpress.XtraGrid
             e.FormattingApplied = True
             If Not args.Appearance.BackColor.IsEmpty Then e.CellStyle.BackColor = args.Appearance.BackColor
             If Not args.Appearance.ForeColor.IsEmpty Then e.CellStyle.ForeColor = args.Appearance.ForeColor
+            If gv IsNot Nothing AndAlso Not gv.OptionsSelection.EnableAppearanceFocusedRow Then
+                ' the focused row keeps the colours of its cells
+                e.CellStyle.SelectionBackColor = e.CellStyle.BackColor
+                e.CellStyle.SelectionForeColor = e.CellStyle.ForeColor
+            End If
         End Sub
 
         ' Writes the rows and the visible columns (display texts) as a table a spreadsheet opens.
