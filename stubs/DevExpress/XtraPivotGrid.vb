@@ -1,6 +1,7 @@
 ' Stand-in for the DevExpress WinForms suite, which can't be had here: DevExpress.XtraPivotGrid
 ' (a cross-tab of a DataTable: the summed data fields by the row fields and the column fields,
-' shown in a DataGridView and exported to a file a spreadsheet opens).
+' shown in a DataGridView under a band of the column field captions, with one header line per
+' column field, and exported to a file a spreadsheet opens).
 
 Imports System.ComponentModel
 Imports DevExpress.Data.PivotGrid
@@ -87,8 +88,11 @@ Namespace DevExpress.XtraPivotGrid
         Implements ISupportInitialize
 
         Private ReadOnly grid As New DataGridView
+        Private ReadOnly columnFieldBand As New Label
         Private data As Object
         Private ReadOnly headers As New List(Of String)
+        ' The headers as shown: a line per column field value.
+        Private ReadOnly headerLines As New List(Of String)
         Private ReadOnly lines As New List(Of IList(Of String))
 
         Public Sub New()
@@ -99,7 +103,12 @@ Namespace DevExpress.XtraPivotGrid
             grid.AllowUserToResizeRows = False
             grid.RowHeadersVisible = False
             grid.BackgroundColor = SystemColors.Window
+            grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+            columnFieldBand.Dock = DockStyle.Top
+            columnFieldBand.TextAlign = ContentAlignment.MiddleLeft
+            ' Docked controls are laid out from the last one added: the band on top, the grid below.
             Controls.Add(grid)
+            Controls.Add(columnFieldBand)
         End Sub
 
         Public ReadOnly Property Fields As New PivotGridFieldCollection
@@ -191,6 +200,7 @@ Namespace DevExpress.XtraPivotGrid
 
         Private Sub Compute()
             headers.Clear()
+            headerLines.Clear()
             lines.Clear()
             Dim rows As DataView = Nothing
             If TypeOf data Is DataTable Then rows = CType(data, DataTable).DefaultView
@@ -238,6 +248,7 @@ Namespace DevExpress.XtraPivotGrid
 
             For Each f As PivotGridField In rowFields
                 headers.Add(f.Caption)
+                headerLines.Add(f.Caption)
             Next
             For Each ck As Object() In colKeys
                 Dim parts As New List(Of String)
@@ -246,8 +257,13 @@ Namespace DevExpress.XtraPivotGrid
                 Next
                 For Each f As PivotGridField In dataFields
                     Dim title As String = String.Join(" / ", parts.ToArray())
-                    If dataFields.Count > 1 OrElse title = "" Then title = If(title = "", f.Caption, title & " - " & f.Caption)
+                    Dim shown As String = String.Join(vbLf, parts.ToArray())
+                    If dataFields.Count > 1 OrElse title = "" Then
+                        title = If(title = "", f.Caption, title & " - " & f.Caption)
+                        shown = If(shown = "", f.Caption, shown & vbLf & f.Caption)
+                    End If
                     headers.Add(title)
+                    headerLines.Add(shown)
                 Next
             Next
 
@@ -277,13 +293,34 @@ Namespace DevExpress.XtraPivotGrid
             grid.Rows.Clear()
             grid.Columns.Clear()
             Dim rowFieldCount As Integer = FieldsIn(PivotArea.RowArea).Count
-            For i As Integer = 0 To headers.Count - 1
+            Dim lineHeight As Integer = Font.Height + 10
+            Dim headerLineCount As Integer = 1
+            Dim rowAreaWidth As Integer = 0
+            For Each h As String In headerLines
+                headerLineCount = Math.Max(headerLineCount, h.Split(CChar(vbLf)).Length)
+            Next
+            For i As Integer = 0 To headerLines.Count - 1
                 Dim gc As New DataGridViewTextBoxColumn
-                gc.HeaderText = headers(i)
+                gc.HeaderText = headerLines(i)
                 gc.SortMode = DataGridViewColumnSortMode.NotSortable
-                If i >= rowFieldCount Then gc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+                If i >= rowFieldCount Then
+                    gc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+                Else
+                    ' the row field captions stand in the last header line
+                    gc.HeaderText = New String(CChar(vbLf), headerLineCount - 1) & headerLines(i)
+                    rowAreaWidth += gc.Width
+                End If
                 grid.Columns.Add(gc)
             Next
+            grid.ColumnHeadersHeight = headerLineCount * lineHeight
+            ' the column field captions stand over the column area
+            Dim captions As New List(Of String)
+            For Each f As PivotGridField In FieldsIn(PivotArea.ColumnArea)
+                captions.Add(f.Caption)
+            Next
+            columnFieldBand.Text = String.Join("   ", captions.ToArray())
+            columnFieldBand.Height = lineHeight
+            columnFieldBand.Padding = New Padding(rowAreaWidth, 0, 0, 0)
             If grid.Columns.Count = 0 Then Return
             For Each line As IList(Of String) In lines
                 Dim values(line.Count - 1) As Object
