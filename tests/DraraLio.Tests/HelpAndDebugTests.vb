@@ -244,6 +244,8 @@ Public Class HelpAndDebugTests
             Dim written = IO.File.ReadAllText(file)
             Assert.Contains("<tr><th>Age</th><th>Units</th><th>Benefit</th><th>Annual / Days30</th>", written)
             Assert.Equal(shownRows + 1, Text.RegularExpressions.Regex.Matches(written, "<tr>").Count)
+            ' closing remembers the state for the next start: the other tests start in California
+            qiu.State.SelectedIndex = qiu.State.FindStringExact("California")
             WhileModal(Sub() f.Close())
         End Using
     End Sub
