@@ -386,7 +386,7 @@ Partial Public Class Mainform
 
         Dim version As String = Application.ProductVersion
 
-        If appdatapath.EndsWith("\" & version) Then
+        If appdatapath.EndsWith(System.IO.Path.DirectorySeparatorChar & version) Then
             appdatapath = appdatapath.Remove(appdatapath.Length - version.Length - 1, version.Length + 1)
         End If
 

@@ -246,7 +246,7 @@ Partial Class Quote_Inputs_Universal
         Me.CheckButton2.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
         Me.CheckButton2.LookAndFeel.UseDefaultLookAndFeel = False
         Me.CheckButton2.Name = "CheckButton2"
-        Me.CheckButton2.Size = New System.Drawing.Size(116, 20)
+        Me.CheckButton2.Size = New System.Drawing.Size(116, 22)
         Me.CheckButton2.TabIndex = 291
         Me.CheckButton2.TabStop = False
         Me.CheckButton2.Text = "Print Old Rates"

@@ -35,7 +35,7 @@ Partial Class Quote_Inputs_Universal
         Me.CheckButton1.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
         Me.CheckButton1.LookAndFeel.UseDefaultLookAndFeel = False
         Me.CheckButton1.Name = "CheckButton1"
-        Me.CheckButton1.Size = New System.Drawing.Size(115, 20)
+        Me.CheckButton1.Size = New System.Drawing.Size(115, 22)
         Me.CheckButton1.TabIndex = 291
         Me.CheckButton1.Text = "Will Print New Rates"
         Me.OtherBenefitsPanel.Controls.Add(Me.PartnershipGridButton)

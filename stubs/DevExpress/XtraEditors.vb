@@ -125,7 +125,9 @@ Namespace DevExpress.XtraEditors
         End Property
     End Class
 
-    ' A toggle button: a click flips Checked.
+    ' A toggle button: a click flips Checked. CheckButtons with the same GroupIndex (>= 0) in the
+    ' same parent form a radio group: checking one unchecks the others, and a click leaves a
+    ' checked one checked.
     Public Class CheckButton
         Inherits SimpleButton
 
@@ -143,12 +145,18 @@ Namespace DevExpress.XtraEditors
                 If value = isChecked Then Return
                 isChecked = value
                 FlatStyle = If(value, FlatStyle.Flat, FlatStyle.Standard)
+                If value AndAlso GroupIndex >= 0 AndAlso Parent IsNot Nothing Then
+                    For Each c As Control In Parent.Controls
+                        Dim other = TryCast(c, CheckButton)
+                        If other IsNot Nothing AndAlso other IsNot Me AndAlso other.GroupIndex = GroupIndex Then other.Checked = False
+                    Next
+                End If
                 RaiseEvent CheckedChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
         Protected Overrides Sub OnClick(ByVal e As EventArgs)
-            Checked = Not Checked
+            If GroupIndex < 0 OrElse Not Checked Then Checked = Not Checked
             MyBase.OnClick(e)
         End Sub
     End Class

@@ -38,22 +38,27 @@ Public Class QuoteEditingTests
         f.Dispose()
     End Sub
 
+    ' The program keeps its settings beside the folders of its versions.
     Private Shared Sub ForgetSettings()
-        Dim settings As String = IO.Path.Combine(Application.UserAppDataPath, "DraraLio.xml")
+        Dim settings As String = IO.Path.Combine(IO.Path.GetDirectoryName(Application.UserAppDataPath), "DraraLio.xml")
         If IO.File.Exists(settings) Then IO.File.Delete(settings)
     End Sub
 
     ''' <summary>
-    ''' Answers the next dialog with the given title once it shows (a modal dialog runs its own
+    ''' Answers the next dialog with the given title (or the one picked) once it shows (a modal dialog runs its own
     ''' loop, so a timer does it). A dialog still open after ten seconds is closed, so no test hangs.
     ''' </summary>
     Private Shared Function Answer(ByVal title As String, ByVal reply As Action(Of Form)) As Timer
+        Return Answer(Function(d) d.Text = title, reply)
+    End Function
+
+    Private Shared Function Answer(ByVal isIt As Func(Of Form, Boolean), ByVal reply As Action(Of Form)) As Timer
         Dim t As New Timer With {.Interval = 100}
         Dim ticks As Integer = 0
         AddHandler t.Tick, Sub()
                                ticks += 1
                                For Each d As Form In Application.OpenForms
-                                   If d.Modal AndAlso d.Text = title Then
+                                   If d.Modal AndAlso isIt(d) Then
                                        t.Stop()
                                        reply(d)
                                        Return
@@ -143,6 +148,39 @@ Public Class QuoteEditingTests
             SendButton(c, c.Width \ 2, c.Height \ 2, False)
         Next
     End Sub
+
+    Private Declare Function XDefaultRootWindow Lib "libX11" (ByVal display As IntPtr) As IntPtr
+    Private Declare Function XInternAtom Lib "libX11" (ByVal display As IntPtr, ByVal name As String, ByVal onlyIfExists As Boolean) As IntPtr
+    Private Declare Function XChangeProperty Lib "libX11" (ByVal display As IntPtr, ByVal window As IntPtr, ByVal [property] As IntPtr, ByVal type As IntPtr, ByVal format As Integer, ByVal mode As Integer, ByRef data As IntPtr, ByVal elements As Integer) As Integer
+
+    ''' <summary>
+    ''' The window manager makes the window the active one, as when the user clicks it (the X
+    ''' server of the tests has no window manager): _NET_ACTIVE_WINDOW of the root window.
+    ''' </summary>
+    Private Shared Sub ActivateWindow(ByVal f As Form)
+        If display = IntPtr.Zero Then display = XOpenDisplay(IntPtr.Zero)
+        Dim window As IntPtr = f.Handle
+        Const XA_WINDOW As Integer = 33
+        XChangeProperty(display, XDefaultRootWindow(display), XInternAtom(display, "_NET_ACTIVE_WINDOW", False), New IntPtr(XA_WINDOW), 32, 0, window, 1)
+        XSync(display, False)
+        For i As Integer = 1 To 10
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
+    End Sub
+
+    Private Shared Function FindControl(Of T As Control)(ByVal root As Control, ByVal text As String) As T
+        For Each c As Control In root.Controls
+            If TypeOf c Is T AndAlso c.Text = text Then Return CType(c, T)
+            Dim inner As T = FindControl(Of T)(c, text)
+            If inner IsNot Nothing Then Return inner
+        Next
+        Return Nothing
+    End Function
+
+    Private Shared Function ItemsOf(ByVal combo As ComboBox) As List(Of String)
+        Return combo.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToList()
+    End Function
 
     ''' <summary>
     ''' A click on the Description of a row of the quote list.
@@ -355,6 +393,103 @@ Public Class QuoteEditingTests
             f = Restart(f)
             Assert.Equal("", f.aFullname.Text)
             Assert.False(f.RememberAgentCheckbox.Checked)
+        Finally
+            Finish(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AStateClickedOnTheMapIsSetAndPriced()
+        Dim f = Start()
+        Try
+            Dim qiu = f.Quote_Inputs_Universal1
+            Answer(Function(d) TypeOf d Is States, Sub(d) UserClick(FindControl(Of LinkLabel)(d, "MT")))
+            UserClick(qiu.StateLabel)
+            Assert.Equal("Montana", qiu.State.Text)
+            Assert.Equal("Two Household, Both Insured", qiu.Married.Text)
+            Assert.Contains("365.70", qiu.cPremium.Text)
+        Finally
+            Finish(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ADoubleClickOnProductInWisconsinSwitchesTheStateEmployeeProductAndTheConfigOffersUniversal()
+        Dim f = Start()
+        Try
+            Dim qiu = f.Quote_Inputs_Universal1
+            qiu.State.Text = "Wisconsin"
+            ' The tests' config has UniversalProductEnabled.
+            Assert.Equal({"Assured Solutions", "Assured Solutions Plus", "Universal"}, ItemsOf(qiu.Product))
+            qiu.Product.Text = "Universal"
+            Assert.NotEqual(Drawing.Color.Yellow, qiu.cPremium.BackColor)
+
+            UserDoubleClick(qiu.ProductLabel)
+            Assert.Contains("WI State Employee", ItemsOf(qiu.Product))
+            qiu.Product.Text = "WI State Employee"
+            Assert.Contains("692.22", qiu.cPremium.Text)
+
+            ' Kept in DraraLio.xml: the next start (in Wisconsin, the state last used) offers it.
+            f = Restart(f)
+            qiu = f.Quote_Inputs_Universal1
+            Assert.Equal("Wisconsin", qiu.State.Text)
+            Assert.Contains("WI State Employee", ItemsOf(qiu.Product))
+            UserDoubleClick(qiu.ProductLabel)
+            Assert.DoesNotContain("WI State Employee", ItemsOf(qiu.Product))
+        Finally
+            Finish(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub OldOrNewRatesAreKeptWithEachQuoteAndThePolicyMaximumTabsShowTheirAmounts()
+        Dim f = Start()
+        Try
+            Dim qiu = f.Quote_Inputs_Universal1
+            UserClick(qiu.CheckButton2)
+            Assert.Equal("Will Print Old Rates", qiu.CheckButton2.Text)
+            Assert.Equal("Print New Rates", qiu.CheckButton1.Text)
+            ' A click on the chosen one leaves it chosen.
+            UserClick(qiu.CheckButton2)
+            Assert.True(qiu.CheckButton2.Checked)
+            Assert.False(qiu.CheckButton1.Checked)
+
+            UserClick(f.sbQuoteAdd)
+            UserClick(qiu.CheckButton1)
+            Assert.False(qiu.CheckButton2.Checked)
+            ClickQuote(f, 0)
+            Assert.True(qiu.CheckButton2.Checked)
+            Assert.True(Document(f).Quotes(0).PrintOldRates)
+            Assert.False(Document(f).Quotes(1).PrintOldRates)
+
+            ' Total, yearly and monthly maximum of 2 years at $100 a day.
+            Assert.Equal("$73,000", qiu.cPolicyMaxLabel.Text)
+            Dim tabs = qiu.MaxTabControl
+            Dim header As Drawing.Rectangle = tabs.GetTabRect(1)
+            UserClick(tabs, header.X + header.Width \ 2, header.Y + header.Height \ 2)
+            Assert.Equal("$36,500", qiu.cPolicyMaxLabel.Text)
+            Assert.Equal("$73,000", qiu.tPolicyMaxLabel.Text)
+            header = tabs.GetTabRect(2)
+            UserClick(tabs, header.X + header.Width \ 2, header.Y + header.Height \ 2)
+            Assert.Equal("$3,042", qiu.cPolicyMaxLabel.Text)
+        Finally
+            Finish(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TheWindowComesBackWhereTheUserLeftIt()
+        Dim f = Start()
+        Try
+            ActivateWindow(f)
+            Assert.Equal(1123, f.Width)
+            ' The user moves the window.
+            f.Location = New Drawing.Point(60, 80)
+            f = Restart(f)
+            ActivateWindow(f)
+            Assert.Equal(New Drawing.Point(60, 80), f.Location)
+            Assert.Equal(1123, f.Width)
+            Assert.Equal(FormWindowState.Normal, f.WindowState)
         Finally
             Finish(f)
         End Try
