@@ -38,9 +38,12 @@ Public Class QuoteEditingTests
         f.Dispose()
     End Sub
 
-    ' The program keeps its settings beside the folders of its versions.
+    ' The program keeps its settings in the user's application data folder, beside the folders
+    ' of its versions.
     Private Shared Sub ForgetSettings()
-        Dim settings As String = IO.Path.Combine(IO.Path.GetDirectoryName(Application.UserAppDataPath), "DraraLio.xml")
+        Dim folder As String = Application.UserAppDataPath
+        If folder.EndsWith(IO.Path.DirectorySeparatorChar & Application.ProductVersion) Then folder = IO.Path.GetDirectoryName(folder)
+        Dim settings As String = IO.Path.Combine(folder, "DraraLio.xml")
         If IO.File.Exists(settings) Then IO.File.Delete(settings)
     End Sub
 
