@@ -61,6 +61,8 @@ Partial Public Class Mainform
         End If
 
         setDisplayNames()
+        ' Filling the name boxes from an opened file is no change of the client.
+        cd.Dirty = False
 
         If System.Configuration.ConfigurationManager.AppSettings("ShowAboutBoxAtStartup") Then
             ShowAboutBox()
@@ -708,10 +710,11 @@ Partial Public Class Mainform
         folder = System.IO.Path.Combine(folder, dd.FileAs)
         System.IO.Directory.CreateDirectory(folder)
         FakeSave()
-        SaveDocument(System.IO.Path.Combine(folder, dd.FileAs & ".uoq"))
+        ' Cleared before the write, as the file keeps the flag: a saved client opens unchanged.
         ' The quote on screen is saved too, so it is the editor's new baseline as well.
         cd.Dirty = False
         Quote_Inputs_Universal1.ChangedSinceLoaded = False
+        SaveDocument(System.IO.Path.Combine(folder, dd.FileAs & ".uoq"))
         dd = Nothing
         Return DialogResult.OK
     End Function

@@ -1,3 +1,5 @@
+Imports System.Runtime.InteropServices
+
 ''' <summary>
 ''' Client files (.uoq): save, open, new, the command line and the "save changes?" question,
 ''' each worked from the main window as the start creates it, answering the modal dialogs
@@ -12,8 +14,8 @@ Public Class ClientFileTests
 
     ''' <summary>
     ''' Answers the modal dialogs in the order they show, one answer each. A dialog shown with no
-    ''' answer left (or one an answer left open) is closed, so no test can hang; AllAnswered
-    ''' then fails the test.
+    ''' answer left, or still open 2 s after its answer, is closed, so no test can hang;
+    ''' AllAnswered then fails the test.
     ''' </summary>
     Private Class Answers
         Implements IDisposable
@@ -44,7 +46,8 @@ Public Class ClientFileTests
             ElseIf pending.Count > 0 Then
                 lastAnswered = dialog
                 ticksOpen = 0
-                pending.Dequeue()(dialog)
+                ' Answered after this tick, so the timer goes on for a dialog the answer opens.
+                dialog.BeginInvoke(pending.Dequeue(), dialog)
                 Return
             End If
             unexpected &= "[" & dialog.Text & "] "
@@ -150,6 +153,125 @@ Public Class ClientFileTests
             Assert.Equal(before, QuotesShown(f))
             answers.AllAnswered()
             f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SaveRefusesANameThatMakesNoFolderAndAsksBeforeReplacing()
+        Dim file = IO.Path.Combine(MainFormTests.QuotesFolder, Agent, "Smith, John", "Smith, John.uoq")
+        Using f = MainFormTests.StartMainform(),
+              answers As New Answers(Sub(d) Click(d, "OK"),
+                                     Sub(d) Click(d, "OK"), Sub(d) Click(d, "Yes"))
+            f.aFullname.Text = "Jane A Doe"
+            f.cFullName.Text = "John/Smith"
+            Menu(f, f.miSave)
+            Assert.Empty(IO.Directory.GetFileSystemEntries(MainFormTests.QuotesFolder))
+            f.cFullName.Text = "John Smith"
+            Menu(f, f.miSave)
+            Assert.True(IO.File.Exists(file))
+            ' A second quote, saved again: the dialog asks before it replaces the client.
+            MouseClick(f.sbQuoteAdd)
+            Menu(f, f.miSave)
+            Using r As New IO.StreamReader(file)
+                Assert.Equal(2, CType(New Xml.Serialization.XmlSerializer(GetType(ClientDocument)).Deserialize(r), ClientDocument).Quotes.Count)
+            End Using
+            answers.AllAnswered()
+            f.Close()
+        End Using
+    End Sub
+
+    ''' <summary>Saves the client of EnterClient from a started main window; returns its quotes.</summary>
+    Private Shared Function SaveAClient() As String
+        Using f = MainFormTests.StartMainform(),
+              answers As New Answers(Sub(d) Click(d, "OK"))
+            EnterClient(f)
+            Menu(f, f.miSave)
+            SaveAClient = QuotesShown(f)
+            answers.AllAnswered()
+            f.Close()
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub StartWithoutAPathShowsDefaultUoq()
+        Dim saved = SaveAClient()
+        IO.File.Copy(ClientFile, IO.Path.Combine(MainFormTests.QuotesFolder, "Default.uoq"))
+        Using answers As New Answers(), f As New Mainform()
+            f.Show()
+            Application.DoEvents()
+            Assert.Equal("John Smith", f.cFullName.Text)
+            Assert.Equal(saved, QuotesShown(f))
+            ' Nothing changed since the start: closing asks nothing.
+            f.Close()
+            Assert.False(f.Visible)
+            answers.AllAnswered()
+        End Using
+    End Sub
+
+    <DllImport("libX11")>
+    Private Shared Function XOpenDisplay(name As IntPtr) As IntPtr
+    End Function
+    <DllImport("libX11")>
+    Private Shared Function XDefaultRootWindow(display As IntPtr) As IntPtr
+    End Function
+    <DllImport("libX11")>
+    Private Shared Function XQueryTree(display As IntPtr, w As IntPtr, ByRef root As IntPtr, ByRef parent As IntPtr, ByRef children As IntPtr, ByRef count As Integer) As Integer
+    End Function
+    <DllImport("libX11")>
+    Private Shared Function XFetchName(display As IntPtr, w As IntPtr, ByRef name As IntPtr) As Integer
+    End Function
+    <DllImport("libX11")>
+    Private Shared Function XFree(p As IntPtr) As Integer
+    End Function
+    <DllImport("libX11")>
+    Private Shared Function XCloseDisplay(display As IntPtr) As Integer
+    End Function
+
+    ''' <summary>The titles of all windows on the display, of every process.</summary>
+    Private Shared Function WindowTitles() As List(Of String)
+        Dim titles As New List(Of String)
+        Dim display = XOpenDisplay(IntPtr.Zero)
+        Dim walk As Action(Of IntPtr) = Nothing
+        walk = Sub(w)
+                   Dim name As IntPtr
+                   If XFetchName(display, w, name) <> 0 AndAlso name <> IntPtr.Zero Then
+                       titles.Add(Marshal.PtrToStringAnsi(name))
+                       XFree(name)
+                   End If
+                   Dim root, parent, children As IntPtr, count As Integer
+                   If XQueryTree(display, w, root, parent, children, count) = 0 Then Return
+                   For i = 0 To count - 1
+                       walk(Marshal.ReadIntPtr(children, i * IntPtr.Size))
+                   Next
+                   If children <> IntPtr.Zero Then XFree(children)
+               End Sub
+        walk(XDefaultRootWindow(display))
+        XCloseDisplay(display)
+        Return titles
+    End Function
+
+    <Fact>
+    Public Sub StartWithAPathOpensThatClient()
+        SaveAClient()
+        Dim home = IO.Path.Combine(IO.Path.GetDirectoryName(MainFormTests.QuotesFolder), "Home")
+        IO.Directory.CreateDirectory(home)
+        Dim start As New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DraraLio.exe") & """ """ & ClientFile & """") With {.UseShellExecute = False}
+        start.EnvironmentVariables("HOME") = home
+        ' The windows of this process (the save above) may still hold that title: the program's is one more.
+        Dim titled As Func(Of Integer) = Function() WindowTitles().FindAll(Function(t) t.StartsWith("John Smith & Mary Smith - DraraLio")).Count
+        Dim ours = titled()
+        Using program = Process.Start(start)
+            Try
+                Dim shown = False
+                For i = 1 To 120
+                    shown = titled() > ours
+                    If shown OrElse program.HasExited Then Exit For
+                    Threading.Thread.Sleep(250)
+                Next
+                Assert.True(shown)
+            Finally
+                If Not program.HasExited Then program.Kill()
+            End Try
         End Using
     End Sub
 
