@@ -143,7 +143,12 @@ Namespace DevExpress.XtraTab
         Private Sub ApplyVisibility(ByVal page As XtraTabPage)
             Dim selected As TabPage = SelectedTab
             If Not page.PageVisible Then
-                If TabPages.Contains(page) Then TabPages.Remove(page)
+                If TabPages.Contains(page) Then
+                    ' Another page is selected first: Mono leaves the page that takes the place of a
+                    ' removed selected page hidden.
+                    If SelectedTab Is page AndAlso TabPages.Count > 1 Then SelectedIndex = If(SelectedIndex = 0, 1, SelectedIndex - 1)
+                    TabPages.Remove(page)
+                End If
             ElseIf Not TabPages.Contains(page) Then
                 Dim at As Integer = 0
                 For Each p As XtraTabPage In allPages
