@@ -8,42 +8,6 @@ Imports DevExpress.XtraBars
 ''' </summary>
 Public Class HelpAndDebugTests
 
-    ' The entry shown for the bar item in the main menu, a tool bar or the status bar (for a list
-    ' item, the entry with that text).
-    Private Shared Function Entry(f As Form, item As BarItem, Optional text As String = Nothing) As ToolStripItem
-        For Each strip In Descendants(f).OfType(Of ToolStrip)()
-            Dim found = Find(strip.Items, item, text)
-            If found IsNot Nothing Then Return found
-        Next
-        Throw New InvalidOperationException("no entry for " & item.Caption)
-    End Function
-
-    Private Shared Function Find(items As ToolStripItemCollection, item As BarItem, text As String) As ToolStripItem
-        For Each it As ToolStripItem In items
-            If it.Tag Is item AndAlso (text Is Nothing OrElse it.Text = text) Then Return it
-            Dim dd = TryCast(it, ToolStripDropDownItem)
-            If dd IsNot Nothing Then
-                Dim inner = Find(dd.DropDownItems, item, text)
-                If inner IsNot Nothing Then Return inner
-            End If
-        Next
-        Return Nothing
-    End Function
-
-    Private Shared Iterator Function Descendants(c As Control) As IEnumerable(Of Control)
-        For Each child As Control In c.Controls
-            Yield child
-            For Each grandchild In Descendants(child)
-                Yield grandchild
-            Next
-        Next
-    End Function
-
-    ' As a mouse click does (PerformClick passes over a button that takes no focus).
-    Private Shared Sub Click(button As Button)
-        GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(button, {EventArgs.Empty})
-    End Sub
-
     Private Shared Function Shown(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(w) w.Visible)
     End Function
@@ -74,7 +38,7 @@ Public Class HelpAndDebugTests
                     If box IsNot Nothing Then
                         boxes.Add(box.Text)
                         Dim no = Descendants(box).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "No")
-                        If no IsNot Nothing Then Click(no) Else box.Close()
+                        If no IsNot Nothing Then Raise(no, "Click") Else box.Close()
                         Return
                     End If
                     If DateTime.Now > deadline Then
@@ -114,7 +78,7 @@ Public Class HelpAndDebugTests
                     If ab Is Nothing Then Return False
                     Assert.Equal("United of Norvinia Assured Quote - Version " & Application.ProductVersion, ab.Text)
                     Assert.True(ab.PictureEdit2.Visible)
-                    Click(ab.SimpleButton1)
+                    Raise(ab.SimpleButton1, "Click")
                     Return True
                 End Function)
             Assert.Empty(Application.OpenForms.OfType(Of Aboutbox)())

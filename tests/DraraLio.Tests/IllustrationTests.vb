@@ -6,119 +6,15 @@ Imports System.Text.RegularExpressions
 ''' the print dialog, the progress form and the file dialog through their controls.
 ''' </summary>
 Public Class IllustrationTests
-    Implements IDisposable
 
     Private Shared ReadOnly Work As String = IO.Path.Combine(IO.Path.GetTempPath(), "DraraLio.Tests", "Illustrations")
 
-    ''' <summary>
-    ''' Answers the modal dialogs in the order they show, one answer each. A dialog shown with no
-    ''' answer left (or left open by its answer) is closed, so no test can hang; Dispose then
-    ''' fails the test.
-    ''' </summary>
-    Private Class Answers
-        Implements IDisposable
-
-        Private ReadOnly pending As New Queue(Of Action(Of Form))
-        Private ReadOnly tm As New Timer With {.Interval = 50}
-        Private lastAnswered As Form
-        Private ticksOpen As Integer
-        Private unexpected As String = ""
-        Private failure As Exception
-
-        Public Sub New(ParamArray answers() As Action(Of Form))
-            For Each a In answers
-                pending.Enqueue(a)
-            Next
-            AddHandler tm.Tick, AddressOf Tick
-            tm.Start()
-        End Sub
-
-        Private Sub Tick(sender As Object, e As EventArgs)
-            Dim dialog As Form = Nothing
-            For Each f As Form In Application.OpenForms
-                If f.Modal AndAlso f.Visible Then dialog = f
-            Next
-            If dialog Is Nothing Then Return
-            If dialog Is lastAnswered Then
-                ticksOpen += 1
-                If ticksOpen < 60 Then Return
-            ElseIf pending.Count > 0 Then
-                lastAnswered = dialog
-                ticksOpen = 0
-                Try
-                    pending.Dequeue()(dialog)
-                Catch ex As Exception
-                    If failure Is Nothing Then failure = ex
-                    dialog.Close()
-                End Try
-                Return
-            End If
-            unexpected &= "[" & dialog.Text & "] "
-            dialog.DialogResult = DialogResult.Cancel
-            dialog.Close()
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            tm.Stop()
-            tm.Dispose()
-            If failure IsNot Nothing Then Throw New Exception("A dialog's answer failed", failure)
-            Assert.Equal("", unexpected)
-            Assert.Equal(0, pending.Count)
-        End Sub
-    End Class
-
-    ''' <summary>The controls of a form or control, all levels down.</summary>
-    Private Shared Iterator Function All(c As Control) As IEnumerable(Of Control)
-        For Each child As Control In c.Controls
-            Yield child
-            For Each grandchild In All(child)
-                Yield grandchild
-            Next
-        Next
-    End Function
-
-    ''' <summary>Clicks the button of a dialog (or message box) that shows this text.</summary>
-    Private Shared Sub Click(dialog As Control, text As String)
-        Dim b = All(dialog).OfType(Of Button)().First(Function(c) c.Text.Replace("&", "") = text)
-        b.PerformClick()
-    End Sub
-
-    ''' <summary>The strip items (menu entries or tool bar buttons) a bar item shows as.</summary>
-    Private Shared Iterator Function Views(items As ToolStripItemCollection, item As DevExpress.XtraBars.BarItem) As IEnumerable(Of ToolStripItem)
-        For Each it As ToolStripItem In items
-            If it.Tag Is item Then Yield it
-            Dim dd = TryCast(it, ToolStripDropDownItem)
-            If dd IsNot Nothing Then
-                For Each found In Views(dd.DropDownItems, item)
-                    Yield found
-                Next
-            End If
-        Next
-    End Function
-
-    ''' <summary>Clicks the program's menu entry for a bar item, as a user does.</summary>
-    Private Shared Sub Menu(f As Mainform, item As DevExpress.XtraBars.BarItem)
-        Views(f.MainMenuStrip.Items, item).Single().PerformClick()
-        Application.DoEvents()
-    End Sub
-
-    ''' <summary>Clicks the program's tool bar button for a bar item, as a user does.</summary>
-    Private Shared Sub Toolbar(f As Mainform, item As DevExpress.XtraBars.BarItem)
-        Dim strips = All(f).OfType(Of ToolStrip)().Where(Function(s) Not TypeOf s Is MenuStrip)
-        strips.SelectMany(Function(s) Views(s.Items, item)).Single().PerformClick()
-        Application.DoEvents()
-    End Sub
-
-    ''' <summary>Raises a control's Click or DoubleClick (named here) as the mouse does.</summary>
-    Private Shared Sub Raise(c As Control, eventName As String)
-        GetType(Control).GetMethod("On" & eventName, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     ''' <summary>Closes the main window, answering No to "save changes?".</summary>
     Private Shared Sub CloseWithoutSaving(f As Mainform)
-        Using New Answers(Sub(d) Click(d, "No"))
+        Using answers As New Answers(Sub(d) Click(d, "No"))
             f.Close()
             Application.DoEvents()
+            answers.AllAnswered()
         End Using
     End Sub
 
@@ -158,19 +54,10 @@ Public Class IllustrationTests
         Assert.Contains("923.06", qiu.cPremium.Text)
     End Sub
 
-    ''' <summary>The program's settings (DraraLio.xml), put back after each test: closing the main
-    ''' window saves them, with the state of its first quote as the next start's state.</summary>
-    Private ReadOnly settingsFile As String = IO.Path.Combine(Application.UserAppDataPath, "DraraLio.xml")
-    Private ReadOnly settings As Byte()
-
+    ''' <summary>Each test's files go to an empty folder.</summary>
     Public Sub New()
         If IO.Directory.Exists(Work) Then IO.Directory.Delete(Work, True)
         IO.Directory.CreateDirectory(Work)
-        If IO.File.Exists(settingsFile) Then settings = IO.File.ReadAllBytes(settingsFile)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        If settings Is Nothing Then IO.File.Delete(settingsFile) Else IO.File.WriteAllBytes(settingsFile, settings)
     End Sub
 
     <Fact>
@@ -180,7 +67,7 @@ Public Class IllustrationTests
             f.cFullName.Text = "John Smith"
             EnterAlabamaQuote(f)
             Dim tab As Integer = -1
-            Using New Answers(
+            Using answers As New Answers(
                 Sub(d)
                     Dim p = CType(d, Quote_Print_Dialog)
                     tab = p.XtraTabControl1.SelectedTabPageIndex
@@ -188,11 +75,12 @@ Public Class IllustrationTests
                     p.OkButton.PerformClick()
                 End Sub,
                 Sub(d)
-                    Dim name = All(d).OfType(Of ComboBox)().First(Function(c) c.Text = "DraraLio.pdf")
+                    Dim name = Descendants(d).OfType(Of ComboBox)().First(Function(c) c.Text = "DraraLio.pdf")
                     name.Text = pdf
                     Click(d, "Save")
                 End Sub)
                 Toolbar(f, f.biPdfFile)
+                answers.AllAnswered()
             End Using
             Assert.Equal(Quote_Print_Dialog.PrintModeEnum.SaveAPdfFile, CType(tab, Quote_Print_Dialog.PrintModeEnum))
             CloseWithoutSaving(f)
@@ -220,13 +108,14 @@ Public Class IllustrationTests
                 qiu.sAge.Text = "55"
                 qiu.cModeMonthly.Checked = True
                 Assert.Equal({"39.20", "31.44", "70.64"}, {qiu.cPremium.Text, qiu.sPremium.Text, qiu.tPremium.Text}.Select(Function(t) t.Substring(t.Length - 5)))
-                Using New Answers(
+                Using answers As New Answers(
                     Sub(d)
                         Dim p = CType(d, Quote_Print_Dialog)
                         Assert.Equal(Quote_Print_Dialog.PrintModeEnum.EmailAPdfFile, CType(p.XtraTabControl1.SelectedTabPageIndex, Quote_Print_Dialog.PrintModeEnum))
                         p.OkButton.PerformClick()
                     End Sub)
                     Menu(f, f.miMailRecipient)
+                    answers.AllAnswered()
                 End Using
                 CloseWithoutSaving(f)
             End Using
@@ -247,7 +136,7 @@ Public Class IllustrationTests
         Dim shown As New List(Of String)
         Using f = MainFormTests.StartMainform()
             EnterAlabamaQuote(f)
-            Using New Answers(
+            Using answers As New Answers(
                 Sub(d)
                     Dim p = CType(d, Quote_Print_Dialog)
                     Assert.Equal(Quote_Print_Dialog.PrintModeEnum.PrintPreview, CType(p.XtraTabControl1.SelectedTabPageIndex, Quote_Print_Dialog.PrintModeEnum))
@@ -255,13 +144,14 @@ Public Class IllustrationTests
                     p.OkButton.PerformClick()
                 End Sub,
                 Sub(d)
-                    Dim page = All(d).OfType(Of Label)().Single(Function(l) l.Text.StartsWith("Page "))
+                    Dim page = Descendants(d).OfType(Of Label)().Single(Function(l) l.Text.StartsWith("Page "))
                     shown.Add(d.Text & ": " & page.Text)
                     Click(d, "Next >")
                     shown.Add(page.Text)
                     d.Close()
                 End Sub)
                 Menu(f, f.miPrintPreview)
+                answers.AllAnswered()
             End Using
             CloseWithoutSaving(f)
         End Using
@@ -278,13 +168,14 @@ Public Class IllustrationTests
         Dim before = If(IO.Directory.Exists(printed), IO.Directory.GetFiles(printed), {})
         Using f = MainFormTests.StartMainform()
             EnterAlabamaQuote(f)
-            Using New Answers(
+            Using answers As New Answers(
                 Sub(d)
                     Dim p = CType(d, Quote_Print_Dialog)
                     Assert.Equal(Quote_Print_Dialog.PrintModeEnum.PrintQuote, CType(p.XtraTabControl1.SelectedTabPageIndex, Quote_Print_Dialog.PrintModeEnum))
                     p.OkButton.PerformClick()
                 End Sub)
                 Toolbar(f, f.biPrint)
+                answers.AllAnswered()
             End Using
             CloseWithoutSaving(f)
         End Using
@@ -328,7 +219,7 @@ Public Class IllustrationTests
                             End If
                         End Sub
                     canceller.Start()
-                    Using New Answers(
+                    Using answers As New Answers(
                         Sub(d)
                             Dim p = CType(d, Quote_Print_Dialog)
                             Assert.Equal(Quote_Print_Dialog.PrintModeEnum.SaveAPdfFile, CType(p.XtraTabControl1.SelectedTabPageIndex, Quote_Print_Dialog.PrintModeEnum))
@@ -336,6 +227,7 @@ Public Class IllustrationTests
                             p.OkButton.PerformClick()
                         End Sub)
                         Toolbar(f, f.biPdfFile)
+                        answers.AllAnswered()
                     End Using
                 End Using
                 Assert.True(cancelled)
@@ -361,7 +253,7 @@ Public Class IllustrationTests
         Dim shown As New List(Of Boolean)
         For Each remove In {True, False}
             Using f = If(shown.Count = 0, MainFormTests.StartMainform(), MainFormTests.StartAgain())
-                Using New Answers(
+                Using answers As New Answers(
                     Sub(d) d.BeginInvoke(Sub() Raise(CType(d, Quote_Print_Dialog).PrintPicture, "DoubleClick")),
                     Sub(d)
                         Dim o = CType(d, Quote_Hidden_Print_Options)
@@ -371,6 +263,7 @@ Public Class IllustrationTests
                     End Sub,
                     Sub(d) Click(d, "Cancel"))
                     Toolbar(f, f.biPrint)
+                    answers.AllAnswered()
                 End Using
                 f.Close()
             End Using

@@ -32,9 +32,9 @@ Public Class QuoteEditingTests
     End Function
 
     Private Shared Sub CloseWindow(ByVal f As Mainform)
-        Dim question As Timer = Answer("Save Current Changes?", Sub(d) Click(d, "No"))
-        f.Close()
-        question.Stop()
+        Using New Answers(Sub(d) Click(d, "No"))
+            f.Close()
+        End Using
         f.Dispose()
     End Sub
 
@@ -43,47 +43,6 @@ Public Class QuoteEditingTests
     Private Shared Sub ForgetSettings()
         Dim settings As String = MainFormTests.SettingsFile()
         If IO.File.Exists(settings) Then IO.File.Delete(settings)
-    End Sub
-
-    ''' <summary>
-    ''' Answers the next dialog with the given title (or the one picked) once it shows (a modal dialog runs its own
-    ''' loop, so a timer does it). A dialog still open after ten seconds is closed, so no test hangs.
-    ''' </summary>
-    Private Shared Function Answer(ByVal title As String, ByVal reply As Action(Of Form)) As Timer
-        Return Answer(Function(d) d.Text = title, reply)
-    End Function
-
-    Private Shared Function Answer(ByVal isIt As Func(Of Form, Boolean), ByVal reply As Action(Of Form)) As Timer
-        Dim t As New Timer With {.Interval = 100}
-        Dim ticks As Integer = 0
-        AddHandler t.Tick, Sub()
-                               ticks += 1
-                               For Each d As Form In Application.OpenForms
-                                   If d.Modal AndAlso isIt(d) Then
-                                       t.Stop()
-                                       reply(d)
-                                       Return
-                                   End If
-                               Next
-                               If ticks > 100 Then
-                                   t.Stop()
-                                   For Each d As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
-                                       If d.Modal Then d.Close()
-                                   Next
-                               End If
-                           End Sub
-        t.Start()
-        Return t
-    End Function
-
-    Private Shared Sub Click(ByVal d As Control, ByVal caption As String)
-        For Each c As Control In d.Controls
-            If TypeOf c Is Button AndAlso c.Text.Replace("&", "") = caption Then
-                CType(c, Button).PerformClick()
-                Return
-            End If
-            Click(c, caption)
-        Next
     End Sub
 
     ' ---- the user's mouse: button events sent through the X server to the control's window ----
@@ -169,15 +128,6 @@ Public Class QuoteEditingTests
             Threading.Thread.Sleep(10)
         Next
     End Sub
-
-    Private Shared Function FindControl(Of T As Control)(ByVal root As Control, ByVal text As String) As T
-        For Each c As Control In root.Controls
-            If TypeOf c Is T AndAlso c.Text = text Then Return CType(c, T)
-            Dim inner As T = FindControl(Of T)(c, text)
-            If inner IsNot Nothing Then Return inner
-        Next
-        Return Nothing
-    End Function
 
     Private Shared Function ItemsOf(ByVal combo As ComboBox) As List(Of String)
         Return combo.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToList()
@@ -279,8 +229,10 @@ Public Class QuoteEditingTests
             Assert.Equal(1, f.tlQuotes.Selection.Count)
 
             ' Delete, after the question, removes the selected quote and loads the one left.
-            Answer("Are you sure?", Sub(d) Click(d, "OK"))
-            UserClick(f.sbQuoteDelete)
+            Using answers As New Answers(Sub(d) Click(d, "OK"))
+                UserClick(f.sbQuoteDelete)
+                answers.AllAnswered()
+            End Using
             Assert.Equal(1, f.tlQuotes.Nodes.Count)
             Assert.Equal("Cheaper", f.tlQuotes.FocusedNode(1))
             Assert.Equal(1, Document(f).Quotes.Count)
@@ -288,14 +240,10 @@ Public Class QuoteEditingTests
             Assert.Equal("55", qiu.cAge.Text)
 
             ' The last quote stays, and nothing is asked.
-            Dim asked As Boolean = False
-            Dim question As Timer = Answer("Are you sure?", Sub(d)
-                                                                asked = True
-                                                                Click(d, "Cancel")
-                                                            End Sub)
-            UserClick(f.sbQuoteDelete)
-            question.Stop()
-            Assert.False(asked)
+            Using answers As New Answers()
+                UserClick(f.sbQuoteDelete)
+                answers.AllAnswered()
+            End Using
             Assert.Equal(1, f.tlQuotes.Nodes.Count)
         Finally
             Finish(f)
@@ -363,14 +311,16 @@ Public Class QuoteEditingTests
             Dim agents As Integer = 0
             Dim clients As Integer = 0
             ' The user types the agent's first letters and presses OK.
-            Answer("Select Existing Agent - DraraLio", Sub(d)
-                                                           Dim pick = CType(d, Quote_Find_Agent)
-                                                           agents = pick.AgentNameTreeList.Nodes.Count
-                                                           pick.TextEdit1.Text = "br"
-                                                           clients = pick.ClientNameTreeList.Nodes.Count
-                                                           UserClick(pick.SimpleButton1)
-                                                       End Sub)
-            UserClick(f.aFullname.Controls.OfType(Of Button)().Single())
+            Using answers As New Answers(Sub(d)
+                                             Dim pick = CType(d, Quote_Find_Agent)
+                                             agents = pick.AgentNameTreeList.Nodes.Count
+                                             pick.TextEdit1.Text = "br"
+                                             clients = pick.ClientNameTreeList.Nodes.Count
+                                             UserClick(pick.SimpleButton1)
+                                         End Sub)
+                UserClick(f.aFullname.Controls.OfType(Of Button)().Single())
+                answers.AllAnswered()
+            End Using
             Assert.Equal(2, agents)
             Assert.Equal(2, clients)
             Assert.Equal("Alice Brown", f.aFullname.Text)
@@ -404,8 +354,10 @@ Public Class QuoteEditingTests
         Dim f = Start()
         Try
             Dim qiu = f.Quote_Inputs_Universal1
-            Answer(Function(d) TypeOf d Is States, Sub(d) UserClick(FindControl(Of LinkLabel)(d, "MT")))
-            UserClick(qiu.StateLabel)
+            Using answers As New Answers(Sub(d) UserClick(Descendants(d).OfType(Of LinkLabel)().First(Function(l) l.Text = "MT")))
+                UserClick(qiu.StateLabel)
+                answers.AllAnswered()
+            End Using
             Assert.Equal("Montana", qiu.State.Text)
             Assert.Equal("Two Household, Both Insured", qiu.Married.Text)
             Assert.Contains("365.70", qiu.cPremium.Text)
