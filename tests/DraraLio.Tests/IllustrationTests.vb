@@ -33,6 +33,25 @@ Public Class IllustrationTests
         Return Regex.Matches(Text.Encoding.ASCII.GetString(pdf), "/Type /Page\b(?!s)").Count
     End Function
 
+    ''' <summary>The one mail the action sends, read from the stand-in's outbox (MAPI_OUTBOX).</summary>
+    Private Shared Function Mailed(action As Action) As String
+        Dim outbox = IO.Path.Combine(Work, "Outbox")
+        Environment.SetEnvironmentVariable("MAPI_OUTBOX", outbox)
+        Try
+            action()
+        Finally
+            Environment.SetEnvironmentVariable("MAPI_OUTBOX", Nothing)
+        End Try
+        Return IO.File.ReadAllText(IO.Directory.GetFiles(outbox, "*.eml").Single())
+    End Function
+
+    ''' <summary>The PDF a mail carries.</summary>
+    Private Shared Function AttachedPdf(mail As String) As Byte()
+        Dim attached = Regex.Match(mail, "filename=""DraraLio.pdf""\r?\n\r?\n([A-Za-z0-9+/=\r\n]+)")
+        Assert.True(attached.Success)
+        Return Convert.FromBase64String(attached.Groups(1).Value)
+    End Function
+
     ''' <summary>
     ''' The quote panel set as a user sets it: Alabama, one insured aged 50, 3 years, 90 days,
     ''' 5% compound, $100 a day, home care and assisted living at half of it, Select, annual, in
@@ -95,37 +114,31 @@ Public Class IllustrationTests
 
     <Fact>
     Public Sub EmailSendsTheCouplesPdfToTheOutbox()
-        Dim outbox = IO.Path.Combine(Work, "Outbox")
-        Environment.SetEnvironmentVariable("MAPI_OUTBOX", outbox)
-        Try
-            Using f = MainFormTests.StartMainform()
-                f.cFullName.Text = "John Smith"
-                f.sFullName.Text = "Mary Smith"
-                Dim qiu = f.Quote_Inputs_Universal1
-                qiu.State.Text = "Georgia"
-                qiu.Married.Text = "Married, Both Insured"
-                qiu.cAge.Text = "60"
-                qiu.sAge.Text = "55"
-                qiu.cModeMonthly.Checked = True
-                Assert.Equal({"39.20", "31.44", "70.64"}, {qiu.cPremium.Text, qiu.sPremium.Text, qiu.tPremium.Text}.Select(Function(t) t.Substring(t.Length - 5)))
-                Using answers As New Answers(
-                    Sub(d)
-                        Dim p = CType(d, Quote_Print_Dialog)
-                        Assert.Equal(Quote_Print_Dialog.PrintModeEnum.EmailAPdfFile, CType(p.XtraTabControl1.SelectedTabPageIndex, Quote_Print_Dialog.PrintModeEnum))
-                        p.OkButton.PerformClick()
-                    End Sub)
-                    Menu(f, f.miMailRecipient)
-                    answers.AllAnswered()
+        Dim mail = Mailed(
+            Sub()
+                Using f = MainFormTests.StartMainform()
+                    f.cFullName.Text = "John Smith"
+                    f.sFullName.Text = "Mary Smith"
+                    Dim qiu = f.Quote_Inputs_Universal1
+                    qiu.State.Text = "Georgia"
+                    qiu.Married.Text = "Married, Both Insured"
+                    qiu.cAge.Text = "60"
+                    qiu.sAge.Text = "55"
+                    qiu.cModeMonthly.Checked = True
+                    Assert.Equal({"39.20", "31.44", "70.64"}, {qiu.cPremium.Text, qiu.sPremium.Text, qiu.tPremium.Text}.Select(Function(t) t.Substring(t.Length - 5)))
+                    Using answers As New Answers(
+                        Sub(d)
+                            Dim p = CType(d, Quote_Print_Dialog)
+                            Assert.Equal(Quote_Print_Dialog.PrintModeEnum.EmailAPdfFile, CType(p.XtraTabControl1.SelectedTabPageIndex, Quote_Print_Dialog.PrintModeEnum))
+                            p.OkButton.PerformClick()
+                        End Sub)
+                        Menu(f, f.miMailRecipient)
+                        answers.AllAnswered()
+                    End Using
+                    CloseWithoutSaving(f)
                 End Using
-                CloseWithoutSaving(f)
-            End Using
-        Finally
-            Environment.SetEnvironmentVariable("MAPI_OUTBOX", Nothing)
-        End Try
-        Dim mail = IO.File.ReadAllText(IO.Directory.GetFiles(outbox, "*.eml").Single())
-        Dim attached = Regex.Match(mail, "filename=""DraraLio.pdf""\r?\n\r?\n([A-Za-z0-9+/=\r\n]+)")
-        Assert.True(attached.Success)
-        Dim text = PdfText(Convert.FromBase64String(attached.Groups(1).Value))
+            End Sub)
+        Dim text = PdfText(AttachedPdf(mail))
         Assert.Matches("Designed for: +John Smith & Mary Smith", text)
         Assert.Matches("Plan Design +John: Age 60 +Mary: Age 55", text)
         Assert.Matches("Your Monthly BSP/PRD Premium +39\.20 +31\.44 +70\.64", text)
@@ -200,45 +213,40 @@ Public Class IllustrationTests
     ''' </summary>
     <Fact>
     Public Sub TheTabChosenSetsTheModeAndCancelStopsTheBatch()
-        Dim outbox = IO.Path.Combine(Work, "Outbox")
-        Environment.SetEnvironmentVariable("MAPI_OUTBOX", outbox)
-        Try
-            Using f = MainFormTests.StartMainform()
-                EnterAlabamaQuote(f)
-                Raise(f.sbQuoteAdd, "Click")
-                Raise(f.SelectAllQuotes, "Click")
-                Assert.Equal(2, f.tlQuotes.Selection.Count)
-                Dim cancelled As Boolean = False
-                Using canceller As New Timer With {.Interval = 50}
-                    AddHandler canceller.Tick,
-                        Sub()
-                            Dim progress = Application.OpenForms.OfType(Of Quote_Progress_Bar)().FirstOrDefault(Function(b) b.Visible)
-                            If progress IsNot Nothing AndAlso progress.statuslabel.Text.StartsWith("Adding") AndAlso Not cancelled Then
-                                cancelled = True
-                                progress.SimpleButton1.PerformClick()
-                            End If
-                        End Sub
-                    canceller.Start()
-                    Using answers As New Answers(
-                        Sub(d)
-                            Dim p = CType(d, Quote_Print_Dialog)
-                            Assert.Equal(Quote_Print_Dialog.PrintModeEnum.SaveAPdfFile, CType(p.XtraTabControl1.SelectedTabPageIndex, Quote_Print_Dialog.PrintModeEnum))
-                            p.XtraTabControl1.SelectedTabPageIndex = Quote_Print_Dialog.PrintModeEnum.EmailAPdfFile
-                            p.OkButton.PerformClick()
-                        End Sub)
-                        Toolbar(f, f.biPdfFile)
-                        answers.AllAnswered()
+        Dim mail = Mailed(
+            Sub()
+                Using f = MainFormTests.StartMainform()
+                    EnterAlabamaQuote(f)
+                    Raise(f.sbQuoteAdd, "Click")
+                    Raise(f.SelectAllQuotes, "Click")
+                    Assert.Equal(2, f.tlQuotes.Selection.Count)
+                    Dim cancelled As Boolean = False
+                    Using canceller As New Timer With {.Interval = 50}
+                        AddHandler canceller.Tick,
+                            Sub()
+                                Dim progress = Application.OpenForms.OfType(Of Quote_Progress_Bar)().FirstOrDefault(Function(b) b.Visible)
+                                If progress IsNot Nothing AndAlso progress.statuslabel.Text.StartsWith("Adding") AndAlso Not cancelled Then
+                                    cancelled = True
+                                    progress.SimpleButton1.PerformClick()
+                                End If
+                            End Sub
+                        canceller.Start()
+                        Using answers As New Answers(
+                            Sub(d)
+                                Dim p = CType(d, Quote_Print_Dialog)
+                                Assert.Equal(Quote_Print_Dialog.PrintModeEnum.SaveAPdfFile, CType(p.XtraTabControl1.SelectedTabPageIndex, Quote_Print_Dialog.PrintModeEnum))
+                                p.XtraTabControl1.SelectedTabPageIndex = Quote_Print_Dialog.PrintModeEnum.EmailAPdfFile
+                                p.OkButton.PerformClick()
+                            End Sub)
+                            Toolbar(f, f.biPdfFile)
+                            answers.AllAnswered()
+                        End Using
                     End Using
+                    Assert.True(cancelled)
+                    CloseWithoutSaving(f)
                 End Using
-                Assert.True(cancelled)
-                CloseWithoutSaving(f)
-            End Using
-        Finally
-            Environment.SetEnvironmentVariable("MAPI_OUTBOX", Nothing)
-        End Try
-        Dim mail = IO.File.ReadAllText(IO.Directory.GetFiles(outbox, "*.eml").Single())
-        Dim attached = Regex.Match(mail, "filename=""DraraLio.pdf""\r?\n\r?\n([A-Za-z0-9+/=\r\n]+)")
-        Dim pdf = Convert.FromBase64String(attached.Groups(1).Value)
+            End Sub)
+        Dim pdf = AttachedPdf(mail)
         Assert.Equal(1, PageCount(pdf))
         Assert.Contains("Quote 001", PdfText(pdf))
         Assert.DoesNotContain("Quote 002", PdfText(pdf))
@@ -273,17 +281,13 @@ Public Class IllustrationTests
 
     <Fact>
     Public Sub HelpMailToTheDevelopersGoesToTheOutbox()
-        Dim outbox = IO.Path.Combine(Work, "Outbox")
-        Environment.SetEnvironmentVariable("MAPI_OUTBOX", outbox)
-        Try
-            Using f = MainFormTests.StartMainform()
-                Menu(f, f.BarButtonItem1)
-                f.Close()
-            End Using
-        Finally
-            Environment.SetEnvironmentVariable("MAPI_OUTBOX", Nothing)
-        End Try
-        Dim mail = IO.File.ReadAllText(IO.Directory.GetFiles(outbox, "*.eml").Single())
+        Dim mail = Mailed(
+            Sub()
+                Using f = MainFormTests.StartMainform()
+                    Menu(f, f.BarButtonItem1)
+                    f.Close()
+                End Using
+            End Sub)
         Assert.Contains("To: SoftwareDevelopers@quote-support.example" & vbCrLf, mail)
         Assert.Contains("Subject: DraraLio - Experience and Suggestions v." & Application.ProductVersion & vbCrLf, mail)
     End Sub
