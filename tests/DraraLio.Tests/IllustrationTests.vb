@@ -217,8 +217,8 @@ Public Class IllustrationTests
             Sub()
                 Using f = MainFormTests.StartMainform()
                     EnterAlabamaQuote(f)
-                    Raise(f.sbQuoteAdd, "Click")
-                    Raise(f.SelectAllQuotes, "Click")
+                    MouseClick(f.sbQuoteAdd)
+                    MouseClick(f.SelectAllQuotes)
                     Assert.Equal(2, f.tlQuotes.Selection.Count)
                     Dim cancelled As Boolean = False
                     Using canceller As New Timer With {.Interval = 50}
