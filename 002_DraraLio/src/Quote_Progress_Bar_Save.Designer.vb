@@ -69,7 +69,7 @@ Partial Class Quote_Progress_Bar_Save
         Me.statuslabel.ForeColor = System.Drawing.Color.White
         Me.statuslabel.Location = New System.Drawing.Point(16, 88)
         Me.statuslabel.Name = "statuslabel"
-        Me.statuslabel.Size = New System.Drawing.Size(312, 24)
+        Me.statuslabel.Size = New System.Drawing.Size(312, 30)
         Me.statuslabel.TabIndex = 2
         Me.statuslabel.Text = "Please wait..."
         Me.statuslabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

@@ -41,7 +41,19 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             MyBase.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+            SetStyle(ControlStyles.ResizeRedraw, True)
             AddHandler Appearance.Changed, Sub() Appearance.ApplyTo(Me, False)
+        End Sub
+
+        ' With a BackColor2 the Appearance's gradient (BackColor to BackColor2) fills the panel.
+        Protected Overrides Sub OnPaintBackground(ByVal e As PaintEventArgs)
+            If Appearance.BackColor2.IsEmpty OrElse ClientSize.Width = 0 OrElse ClientSize.Height = 0 Then
+                MyBase.OnPaintBackground(e)
+                Return
+            End If
+            Using brush As New Drawing2D.LinearGradientBrush(ClientRectangle, Appearance.BackColor, Appearance.BackColor2, Appearance.GradientMode)
+                e.Graphics.FillRectangle(brush, ClientRectangle)
+            End Using
         End Sub
 
         Public ReadOnly Property Appearance As New AppearanceObject
@@ -105,7 +117,9 @@ Namespace DevExpress.XtraEditors
 
         Private focusAllowed As Boolean = True
 
+        ' The ordinary button face, not the parent's background, unless the Appearance sets a color.
         Public Sub New()
+            BackColor = SystemColors.Control
             AddHandler Appearance.Changed, Sub() Appearance.ApplyTo(Me, True)
         End Sub
 

@@ -409,6 +409,7 @@ Namespace DevExpress.XtraTreeList
             AddHandler grid.CellClick, AddressOf GridCellClick
             AddHandler grid.CellValueChanged, AddressOf GridCellValueChanged
             AddHandler grid.CellFormatting, AddressOf GridCellFormatting
+            AddHandler grid.CellPainting, AddressOf GridCellPainting
             AddHandler grid.CellParsing, AddressOf GridCellParsing
             AddHandler grid.DataError, Sub(s, e) e.ThrowException = False
             AddHandler grid.MouseDown, Sub(s, e)
@@ -1078,6 +1079,23 @@ Namespace DevExpress.XtraTreeList
             If c Is Nothing OrElse e.Value Is Nothing Then Return
             e.Value = c.Format.GetDisplayText(e.Value)
             e.FormattingApplied = True
+        End Sub
+
+        ' Mono's DataGridView draws "&" as a shortcut-key mark: a text with "&" is drawn as it is.
+        Private Sub GridCellPainting(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs)
+            Dim text As String = TryCast(e.FormattedValue, String)
+            If e.RowIndex < 0 OrElse text Is Nothing OrElse Not text.Contains("&") Then Return
+            e.Paint(e.ClipBounds, e.PaintParts And Not DataGridViewPaintParts.ContentForeground)
+            Dim flags As TextFormatFlags = TextFormatFlags.NoPrefix Or TextFormatFlags.EndEllipsis Or TextFormatFlags.VerticalCenter
+            Select Case e.CellStyle.Alignment
+                Case DataGridViewContentAlignment.TopCenter, DataGridViewContentAlignment.MiddleCenter, DataGridViewContentAlignment.BottomCenter
+                    flags = flags Or TextFormatFlags.HorizontalCenter
+                Case DataGridViewContentAlignment.TopRight, DataGridViewContentAlignment.MiddleRight, DataGridViewContentAlignment.BottomRight
+                    flags = flags Or TextFormatFlags.Right
+            End Select
+            Dim selected As Boolean = (e.State And DataGridViewElementStates.Selected) <> 0
+            TextRenderer.DrawText(e.Graphics, text, e.CellStyle.Font, e.CellBounds, If(selected, e.CellStyle.SelectionForeColor, e.CellStyle.ForeColor), flags)
+            e.Handled = True
         End Sub
 
         Private Sub GridCellParsing(ByVal sender As Object, ByVal e As DataGridViewCellParsingEventArgs)
