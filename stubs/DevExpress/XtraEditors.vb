@@ -81,7 +81,7 @@ Namespace DevExpress.XtraEditors
         Inherits PanelControl
 
         Public Sub New()
-            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer, True)
+            SetStyle(ControlStyles.OptimizedDoubleBuffer, True)
         End Sub
 
         Private ReadOnly Property CaptionHeight As Integer
