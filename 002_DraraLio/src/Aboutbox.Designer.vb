@@ -8,6 +8,9 @@ Partial Class Aboutbox
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
+        If disposing AndAlso Timer1 IsNot Nothing Then
+            Timer1.Dispose()
+        End If
         MyBase.Dispose(disposing)
     End Sub
 
@@ -114,6 +117,7 @@ Partial Class Aboutbox
         '
         'Timer1
         '
+        Me.Timer1.Enabled = True
         Me.Timer1.Interval = 5000
         Me.Timer1.SynchronizingObject = Me
         '
