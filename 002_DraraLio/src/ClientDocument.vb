@@ -123,6 +123,7 @@ Public Class ClientDocument
         ClientInfo.Address2 = ""
         ClientInfo.City = ""
         ClientInfo.Company = ""
+        ClientInfo.Birthdate = DateTime.MinValue
         ClientInfo.DefaultAge = Nothing
         ClientInfo.DefaultApplicationState = ""
         ClientInfo.DefaultRateClass = ""
@@ -158,6 +159,7 @@ Public Class ClientDocument
         SpouseInfo.PhoneNumber = ""
         SpouseInfo.State = ""
         SpouseInfo.Zip = ""
+        SpouseInfo.Birthdate = DateTime.MinValue
     End Sub
     '-----------------------------------------------------------------------------------------
 End Class
