@@ -36,6 +36,7 @@ Partial Public Class Mainform
 		End If
 		DumpCoreRates.ShowDialog()
 		' Releasing the dialog means each click builds a fresh one.
+		DumpCoreRates.Dispose()
 		DumpCoreRates = Nothing
 	End Sub
 
@@ -64,6 +65,7 @@ Partial Public Class Mainform
 		' cursor while it is shown.
 		Cursor = o
 		f.ShowDialog()
+		f.Dispose()
 		f = Nothing
 		i = Nothing
 		q = Nothing
@@ -213,12 +215,14 @@ Partial Public Class Mainform
             End If
 
             ' The message is sent only if logon succeeds, but Reset and Logoff run either way.
-            If objMAPI.Logon(Me.Handle) Then
-                objMAPI.Send(Subject, Body)
-            End If
-
-            objMAPI.Reset()
-            objMAPI.Logoff()
+            Try
+                If objMAPI.Logon(Me.Handle) Then
+                    objMAPI.Send(Subject, Body)
+                End If
+            Finally
+                objMAPI.Reset()
+                objMAPI.Logoff()
+            End Try
             objMAPI = Nothing
 
         Catch ex As Exception
@@ -258,8 +262,11 @@ Partial Public Class Mainform
 			Dim p As XmlSerializer = New XmlSerializer(GetType(ClientDocument))
 			Dim w As TextWriter = New StreamWriter(filename)
 
-			p.Serialize(w, cd)
-			w.Close()
+			Try
+				p.Serialize(w, cd)
+			Finally
+				w.Close()
+			End Try
 			w = Nothing
 			p = Nothing
 		Catch ex As Exception
@@ -282,8 +289,11 @@ Partial Public Class Mainform
             ' Any failure, including a missing file or a document without agent info, returns an
             ' empty string without a message.
             c = Nothing
-            c = p.Deserialize(w)
-            w.Close()
+            Try
+                c = p.Deserialize(w)
+            Finally
+                w.Close()
+            End Try
             w = Nothing
             p = Nothing
             s = c.AgentInfo.FullName
@@ -303,8 +313,11 @@ Partial Public Class Mainform
             ' blank document.
             cd = Nothing
 
-            cd = p.Deserialize(w)
-            w.Close()
+            Try
+                cd = p.Deserialize(w)
+            Finally
+                w.Close()
+            End Try
             w = Nothing
             p = Nothing
         Catch ex As Exception
