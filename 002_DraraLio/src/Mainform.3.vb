@@ -64,7 +64,13 @@ Partial Public Class Mainform
         ' Filling the name boxes from an opened file is no change of the client.
         cd.Dirty = False
 
-        If System.Configuration.ConfigurationManager.AppSettings("ShowAboutBoxAtStartup") Then
+        Dim ShowAboutBoxAtStartup As Boolean = False
+        Try
+            ShowAboutBoxAtStartup = System.Configuration.ConfigurationManager.AppSettings("ShowAboutBoxAtStartup")
+        Catch
+        End Try
+
+        If ShowAboutBoxAtStartup Then
             ShowAboutBox()
         End If
     End Sub
@@ -480,6 +486,7 @@ Partial Public Class Mainform
         Catch ex As Exception
 
         Finally
+            If file IsNot Nothing Then file.Close()
             file = Nothing
         End Try
         xs = Nothing
@@ -591,9 +598,12 @@ Partial Public Class Mainform
 
     Private Sub CreateBlankClientDocument()
         Try
-            ' Passes the Guid column of the focused quote. Any exception in this block, such
-            ' as no focused node, skips the prompt, and a new client is still created.
+            ' Passes the Guid column of the focused quote. With no focused node, the prompt
+            ' below still runs.
             getActiveQuote(Me.tlQuotes.FocusedNode.Item(0))
+        Catch ex As Exception
+        End Try
+        Try
             Select Case SaveChanges("create a new Client")
                 Case DialogResult.Yes
                     'the user wants to save their current work but they did it from the menu option rather than file --> save so i have to bring the dialog up if it has never been saved before
@@ -602,6 +612,7 @@ Partial Public Class Mainform
                     Exit Sub
             End Select
         Catch ex As Exception
+            Exit Sub
 
         End Try
 
