@@ -161,9 +161,8 @@ Partial Public Class Mainform
         If filename.Length >= 250 Then
             Return False
         End If
-        ' GetInvalidPathChars does not contain the separators, so these are checked one by one
-        ' below.
-        For Each c As Char In System.IO.Path.GetInvalidPathChars
+        ' The separators are also checked one by one below.
+        For Each c As Char In System.IO.Path.GetInvalidFileNameChars
             If filename.IndexOf(c) >= 0 Then
                 Return False
             End If
