@@ -133,6 +133,7 @@ Public Class Quote_Find_Agent
     End Sub
     Private Sub AgentNameTreeList_FocusedNodeChanged(ByVal sender As Object, ByVal e As DevExpress.XtraTreeList.FocusedNodeChangedEventArgs) Handles AgentNameTreeList.FocusedNodeChanged
         ClientNameTreeList.Nodes.Clear()
+        pFileAs = ""
         ' The client list is cleared before the null check, so it never keeps clients of an
         ' earlier agent.
         If e.Node IsNot Nothing Then
