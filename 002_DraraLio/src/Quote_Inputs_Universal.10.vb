@@ -477,7 +477,8 @@ Partial Public Class Quote_Inputs_Universal
             If cTemp.Restore <> sTemp.Restore Then markRestoreBoth()
             If cTemp.RgYears <> sTemp.RgYears Then markRgBoth()
             If cTemp.RgBuiltInEnabled <> sTemp.RgBuiltInEnabled Then markRgBuiltInBoth()
-            If (((cTemp.Age <= 64) And (sTemp.Age <= 64)) Or (Not (((cTemp.Age <= 65) And (cTemp.Rop = Enums.Rop.Full)) Or ((sTemp.Age <= 65) And (sTemp.Rop = Enums.Rop.LessClaims)) Or ((cTemp.Age <= 65) And (cTemp.Rop = Enums.Rop.LessClaims)) Or ((sTemp.Age <= 65) And (sTemp.Rop = Enums.Rop.LessClaims)) Or ((cTemp.Age <= 64) And (cTemp.Rop = Enums.Rop.BeforeAge65)) Or ((sTemp.Age <= 64) And (sTemp.Rop = Enums.Rop.LessClaims)) Or ((cTemp.Age >= 65) And (cTemp.Rop = Enums.Rop.None)) Or ((sTemp.Age >= 65) And (sTemp.Rop = Enums.Rop.None))))) Then
+            Dim ropAge As Integer = If(cTemp.State = Enums.State.Minnesota, 59, 64)
+            If ((cTemp.Age <= ropAge) And (sTemp.Age <= ropAge)) Or (Not (((cTemp.Age <= ropAge) And (cTemp.Rop = Enums.Rop.BeforeAge65)) Or ((cTemp.Age >= ropAge + 1) And (cTemp.Rop = Enums.Rop.None)) Or ((sTemp.Age <= ropAge) And (sTemp.Rop = Enums.Rop.BeforeAge65)) Or ((sTemp.Age >= ropAge + 1) And (sTemp.Rop = Enums.Rop.None)))) Then
                 If cTemp.Rop <> sTemp.Rop Then markRopBoth()
             End If
             If cTemp.Sbpn <> sTemp.Sbpn Then markSbpnBoth()
