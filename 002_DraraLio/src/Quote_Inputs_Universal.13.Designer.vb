@@ -281,7 +281,7 @@ Partial Class Quote_Inputs_Universal
         Me.GroupPanel.Controls.Add(Me.GroupGridButton)
         Me.GroupPanel.Location = New System.Drawing.Point(533, 190)
         Me.GroupPanel.Name = "GroupPanel"
-        Me.GroupPanel.Size = New System.Drawing.Size(113, 75)
+        Me.GroupPanel.Size = New System.Drawing.Size(113, 85)
         Me.GroupPanel.TabIndex = 284
         Me.GroupPanel.Text = "Association"
         Me.sGroup15Percent.Location = New System.Drawing.Point(94, 66)

@@ -279,9 +279,9 @@ Partial Public Class Quote_Inputs_Universal
         Me.ModePanel.Controls.Add(Me.sModeImage)
         Me.ModePanel.Controls.Add(Me.cModeImage)
         Me.ModePanel.Controls.Add(Me.ModeGridButton)
-        Me.ModePanel.Location = New System.Drawing.Point(533, 268)
+        Me.ModePanel.Location = New System.Drawing.Point(533, 278)
         Me.ModePanel.Name = "ModePanel"
-        Me.ModePanel.Size = New System.Drawing.Size(113, 120)
+        Me.ModePanel.Size = New System.Drawing.Size(113, 110)
         Me.ModePanel.TabIndex = 283
         Me.ModePanel.Text = "Mode"
         '
