@@ -424,6 +424,7 @@ Partial Public Class Quote_Inputs_Universal
         ' The picked state is applied however the dialog was closed. The counter is not raised, so
         ' this counts as a user change.
         setState(0, f.StatePicked)
+        f.Dispose()
         f = Nothing
     End Sub
 
