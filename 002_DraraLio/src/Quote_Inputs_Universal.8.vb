@@ -372,6 +372,8 @@ Partial Public Class Quote_Inputs_Universal
                 markInflationStepRate5(cs)
             Case DrariNoRateEngine.Enums.Inflation.StepRate4
                 markInflationStepRate4(cs)
+            Case DrariNoRateEngine.Enums.Inflation.StepRate3
+                markInflationStepRate3(cs)
         End Select
     End Sub
 
