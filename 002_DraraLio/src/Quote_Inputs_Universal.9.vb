@@ -447,6 +447,7 @@ Partial Public Class Quote_Inputs_Universal
     ''' </summary>
     Private Sub markRgAll(ByVal cs As Short)
         markRgNone(cs)
+        markRgYears3(cs)
         markRgYears5(cs)
         markRgYears6(cs)
         markRgYears7(cs)
