@@ -151,6 +151,7 @@ Public Class Quote_Open_Client
 
     ' Clears the client list first, so it never shows the clients of the previous agent.
     ClientNameTreeList.Nodes.Clear()
+    pFileAs = ""
 
     If Not e.Node Is Nothing Then
       If Not e.Node.Item(0).ToString = "" Then
