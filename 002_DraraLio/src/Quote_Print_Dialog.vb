@@ -219,6 +219,7 @@ Public Class Quote_Print_Dialog
         If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
             pApplicationDefaultSettings.RemoveDarkReportBanners = f.chkRemoveDarkReportBanners.Checked
         End If
+        f.Dispose()
         f = Nothing
 
     End Sub
