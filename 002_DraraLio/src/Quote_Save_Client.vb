@@ -132,7 +132,7 @@ Public Class Quote_Save_Client
             ' Only the first keystroke into an empty spouse box copies the client's family name.
             ' Example: with client "John Smith", typing "M" gives "M Smith" with the caret after
             ' the "M", so the given name can be typed on.
-            If Trim(e.OldValue) = "" Then
+            If Trim(e.OldValue) = "" AndAlso Len(Trim(e.NewValue)) = 1 Then
                 Dim clientParsedName As ParsedName = parser.Parse(cFullName.Text)
                 sFullName.Text = Trim(e.NewValue & " " & clientParsedName.Family)
                 sFullName.SelectionStart = 1
@@ -287,7 +287,11 @@ Public Class Quote_Save_Client
         scpname = parser.Parse(sSpouseFullname)
         apname = parser.Parse(sAgentFullname)
         cFileAs = parseFileAs(cpname.Family, cpname.Given, cpname.Other)
-        pAgentFileAs = parseFileAs(apname.Family, apname.Given, apname.Other)
+        If AgentTabControl.SelectedTabPageIndex = 0 AndAlso Not AgentNameTreeList.FocusedNode Is Nothing Then
+            pAgentFileAs = AgentNameTreeList.FocusedNode(0)
+        Else
+            pAgentFileAs = parseFileAs(apname.Family, apname.Given, apname.Other)
+        End If
         pFileAs = parseFileAs(cFileAs, cpname.Family, cpname.Given, cpname.Other, scpname.Family, scpname.Given, scpname.Other)
         selectedFileAs = pFileAs
         ' Past the early exit this needs ApplicationDefaultSettings to have been set.
@@ -389,6 +393,7 @@ Public Class Quote_Save_Client
 
         ErrorProvider1.SetError(aFullName, "")
         ErrorProvider1.SetError(cFullName, "")
+        ErrorProvider1.SetError(sFullName, "")
         If Me.DialogResult = DialogResult.OK Then
             ' Agent text is checked only on the new-agent tab; on the other tab the name is an
             ' existing folder's.
@@ -450,7 +455,7 @@ Public Class Quote_Save_Client
         If filename = "" Then Return True
         If filename.Length >= 250 Then Return False
 
-        Dim invalids As Char() = System.IO.Path.GetInvalidPathChars()
+        Dim invalids As Char() = System.IO.Path.GetInvalidFileNameChars()
         Dim invalid As Char
         For Each invalid In invalids
             If filename.IndexOf(invalid) >= 0 Then
