@@ -2,8 +2,8 @@ Imports System.IO
 Imports System.Reflection
 Module Quote_Utilities
     ''' <summary>
-    ''' Writes the embedded guide to the temp folder only when no file for this application version
-    ''' is there. An existing copy is opened as is.
+    ''' Writes the embedded guide to the temp folder only when no complete file for this application
+    ''' version is there. An existing complete copy is opened as is.
     ''' </summary>
     Friend Sub launchAgentGuide()
         Dim filename As String
@@ -14,7 +14,7 @@ Module Quote_Utilities
         filenamewithpath = Path.Combine(filenamewithpath, filename)
 
         Try
-            If File.Exists(filenamewithpath) Then
+            If File.Exists(filenamewithpath) AndAlso New FileInfo(filenamewithpath).Length = ResourceLength("DraraLio.DrariNoAgentGuide.pdf") Then
                 'already exists -- try to launch
             Else
                 'jit create file
@@ -32,6 +32,12 @@ Module Quote_Utilities
 
         End Try
     End Sub
+    Private Function ResourceLength(ByVal resourcename As String) As Long
+        Using s As Stream = System.Reflection.Assembly.LoadFrom(Application.ExecutablePath).GetManifestResourceStream(resourcename)
+            If s Is Nothing Then Return -1
+            Return s.Length
+        End Using
+    End Function
     Friend Sub LaunchDoc(ByVal filename As String)
         Dim proc As ProcessStartInfo
 
@@ -63,8 +69,8 @@ Module Quote_Utilities
         ' uses buffer.Length, so all of them are filled.
         Dim buffer(bufferSize) As Byte
         Dim numOfReadBytes As Int32
-        Dim theRealFile As IO.Stream
-        Dim theResource As IO.Stream
+        Dim theRealFile As IO.Stream = Nothing
+        Dim theResource As IO.Stream = Nothing
 
         Try
             thisAssembly = System.Reflection.Assembly.LoadFrom(Application.ExecutablePath)
@@ -85,6 +91,8 @@ Module Quote_Utilities
            vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical, _
                   "United of Norvinia")
         Finally
+            If theResource IsNot Nothing Then theResource.Close()
+            If theRealFile IsNot Nothing Then theRealFile.Close()
             theResource = Nothing
             theRealFile = Nothing
             thisAssembly = Nothing
