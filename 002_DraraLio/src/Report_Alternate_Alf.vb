@@ -8,6 +8,13 @@ Public Class report_alternate_alf
     ''' same_as_quote value. The premium columns are bound to premium_1 through premium_7.
     ''' </summary>
     Private Sub Detail_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles Detail.BeforePrint
+        Me.premium1.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.premium2.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.premium3.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.premium4.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.premium5.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.premium6.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.premium7.Borders = DevExpress.XtraPrinting.BorderSide.None
         Select Case CInt(GetCurrentColumnValue("same_as_quote"))
             Case 1
                 Me.premium1.Borders = DevExpress.XtraPrinting.BorderSide.All
