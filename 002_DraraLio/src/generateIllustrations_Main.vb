@@ -85,8 +85,8 @@ Partial Module generateIllustrations
             ' Header and footer share the level, so each quote gets its own group pair. The level
             ' rises by one with each quote.
             newBand.Level = onegroup
-            ' Breaking after both bands starts each quote on a new page.
-            newBand.PageBreak = PageBreak.AfterBand
+            ' Breaking after the footer band starts each quote on a new page.
+            newBand.PageBreak = PageBreak.None
             assembled_report.Bands.Add(newBand)
 
             'create the dataset and then pass it to the individual report
@@ -219,6 +219,7 @@ Partial Module generateIllustrations
             cover_report.DataSource = ds
             cover_report.CreateDocument()
             addBandWithSubreport(oneReport, cover_report, "bandgroupfooter" & bandCount.ToString())
+            currentBand = "bandgroupfooter" & bandCount.ToString()
             bandCount = bandCount + 1
             cover_report = Nothing
             'have to increment this if the cover page is shown
@@ -623,8 +624,8 @@ Partial Module generateIllustrations
         Dim currentSubreportBand As Band
         ' The band is looked up by name, so every band added here must have a unique name.
         ' Removing the page break from the last band added avoids an extra break, since the outer
-        ' group footer in assembleALLReports already breaks after each quote. If only the cover
-        ' page is shown, currentBand is still "Detail" and that band is changed instead.
+        ' group footer in assembleALLReports already breaks after each quote. If no page is
+        ' added, currentBand is still "Detail" and that band is changed instead.
         currentSubreportBand = oneReport.Bands(currentBand)
         currentSubreportBand.PageBreak = PageBreak.None
 
