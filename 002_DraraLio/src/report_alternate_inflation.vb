@@ -21,6 +21,12 @@ Public Class report_alternate_inflation
 
         ' The value picks the premium column, 1 to 6, that matches the current quote. A Nothing
         ' value converts to 0 and lands in Case Else.
+        premium1.Borders = DevExpress.XtraPrinting.BorderSide.None
+        premium2.Borders = DevExpress.XtraPrinting.BorderSide.None
+        premium3.Borders = DevExpress.XtraPrinting.BorderSide.None
+        premium4.Borders = DevExpress.XtraPrinting.BorderSide.None
+        premium5.Borders = DevExpress.XtraPrinting.BorderSide.None
+        premium6.Borders = DevExpress.XtraPrinting.BorderSide.None
         Select Case CInt(GetCurrentColumnValue("same_as_quote"))
             Case 1
                 premium1.Borders = DevExpress.XtraPrinting.BorderSide.All
@@ -35,8 +41,8 @@ Public Class report_alternate_inflation
             Case 6
                 premium6.Borders = DevExpress.XtraPrinting.BorderSide.All
 
-            ' Only this branch clears borders. Cases 1 to 6 outline one column and leave the other
-            ' five as earlier rows set them.
+            ' All borders are cleared before the Select. Cases 1 to 6 then outline one column and
+            ' leave the other five clear.
             Case Else
                 'reset everything:
                 premium1.Borders = DevExpress.XtraPrinting.BorderSide.None
