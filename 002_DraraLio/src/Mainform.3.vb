@@ -19,6 +19,7 @@ Partial Public Class Mainform
     Private Sub ShowAboutBox()
         Dim ab As New Aboutbox
         ab.ShowDialog()
+        ab.Dispose()
         ab = Nothing
     End Sub
 
@@ -662,6 +663,7 @@ Partial Public Class Mainform
             setDisplayNames()
             cd.Dirty = False
         End If
+        dd.Dispose()
         dd = Nothing
     End Sub
 
@@ -726,6 +728,7 @@ Partial Public Class Mainform
         cd.Dirty = False
         Quote_Inputs_Universal1.ChangedSinceLoaded = False
         SaveDocument(System.IO.Path.Combine(folder, dd.FileAs & ".uoq"))
+        dd.Dispose()
         dd = Nothing
         Return DialogResult.OK
     End Function

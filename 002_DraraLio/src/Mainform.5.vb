@@ -293,6 +293,7 @@ Partial Public Class Mainform
             setDisplayNames()
             cd.Dirty = True
         End If
+        aff.Dispose()
         aff = Nothing
     End Sub
 
