@@ -108,8 +108,8 @@ Partial Public Class Mainform
         busy = busy + 1
 
         ' Only when the spouse field was empty is the client's family name appended to the first
-        ' typed text. If it parses to Smith, typing "M" gives "M Smith".
-        If Trim(cFullName.Text) <> "" AndAlso Trim(e.OldValue) = "" Then
+        ' typed character. If it parses to Smith, typing "M" gives "M Smith"; a pasted name is kept.
+        If Trim(cFullName.Text) <> "" AndAlso Trim(e.OldValue) = "" AndAlso Len(Trim(e.NewValue)) = 1 Then
             parsedfullname = fnp.Parse(cFullName.Text)
             sFullName.Text = Trim(e.NewValue & " " & parsedfullname.Family)
             ' Puts the caret after the first typed character so typing continues before the family
