@@ -262,6 +262,11 @@ Public Class QuoteEditingTests
             Assert.Equal("M Smith", f.sFullName.Text)
             f.sFullName.SelectedText = "ary"
             Assert.Equal("Mary Smith", f.sFullName.Text)
+            ' A full name pasted into the empty box stays as it is.
+            f.sFullName.Text = ""
+            f.sFullName.SelectedText = "Mary Jones"
+            Assert.Equal("Mary Jones", f.sFullName.Text)
+            f.sFullName.Text = "Mary Smith"
             f.aFullname.Focus()
             f.aFullname.Text = "Dr. Alice Brown Jr."
 
