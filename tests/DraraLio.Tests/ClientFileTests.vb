@@ -86,6 +86,24 @@ Public Class ClientFileTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AnAgentFolderPickedInTheSaveDialogIsTheFolderSavedInto()
+        Using f = MainFormTests.StartMainform(),
+              answers As New Answers(Sub(d)
+                                         Dim s = CType(d, Quote_Save_Client)
+                                         s.AgentNameTreeList.FocusedNode = s.AgentNameTreeList.Nodes(0)
+                                         Click(d, "OK")
+                                     End Sub)
+            ' A folder name that is not in the "Family, Given" form of the names the program files.
+            IO.Directory.CreateDirectory(IO.Path.Combine(MainFormTests.QuotesFolder, "Acme Agency"))
+            f.cFullName.Text = "John Smith"
+            Menu(f, f.miSave)
+            answers.AllAnswered()
+            f.Close()
+        End Using
+        Assert.True(IO.File.Exists(IO.Path.Combine(MainFormTests.QuotesFolder, "Acme Agency", "Smith, John", "Smith, John.uoq")))
+    End Sub
+
     ''' <summary>Saves the client of EnterClient from a started main window; returns its quotes.</summary>
     Private Shared Function SaveAClient() As String
         Using f = MainFormTests.StartMainform(),
