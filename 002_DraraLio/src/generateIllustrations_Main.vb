@@ -226,7 +226,7 @@ Partial Module generateIllustrations
             pageInAllReports = 2
         End If
 
-        Dim pagenumber As Integer
+        Dim bandheight As Integer
         If (qt.show_quote_page = True) Then
             createData_QuotePage(ds, qt)
             Dim quote_report As report_quote
@@ -235,10 +235,10 @@ Partial Module generateIllustrations
             quote_report.CreateDocument()
             createReport_QuotePage(quote_report, qt)
 
-            ' Despite its name, pagenumber holds a band height: the page budget minus the rendered
-            ' subreport height. Example: 825 - 600 = 225.
-            pagenumber = reportHeight - getReportHeight(quote_report)
-            addBandWithSubreport(oneReport, quote_report, "bandgroupfooter" & bandCount.ToString(), pagenumber)
+            ' The band height is the page budget minus the rendered subreport height. Example:
+            ' 825 - 600 = 225.
+            bandheight = reportHeight - getReportHeight(quote_report)
+            addBandWithSubreport(oneReport, quote_report, "bandgroupfooter" & bandCount.ToString(), bandheight)
             currentBand = "bandgroupfooter" & bandCount.ToString()
             bandCount = bandCount + 1
             quote_report = Nothing
