@@ -81,7 +81,7 @@ Partial Class Quote_Inputs_Universal
         Me.sPayPeriodPayto65.Size = New System.Drawing.Size(17, 17)
         Me.sPayPeriodPayto65.TabIndex = 24
         Me.sPayPeriodPayto65.TabStop = False
-        Me.cPayPeriodPayto65.Location = New System.Drawing.Point(Maxage, 66)
+        Me.cPayPeriodPayto65.Location = New System.Drawing.Point(79, 66)
         Me.cPayPeriodPayto65.Name = "cPayPeriodPayto65"
         Me.cPayPeriodPayto65.Properties.AutoHeight = False
         Me.cPayPeriodPayto65.Properties.Caption = ""
@@ -113,7 +113,7 @@ Partial Class Quote_Inputs_Universal
         Me.sPayPeriodPay20.Size = New System.Drawing.Size(17, 17)
         Me.sPayPeriodPay20.TabIndex = 23
         Me.sPayPeriodPay20.TabStop = False
-        Me.cPayPeriodPay20.Location = New System.Drawing.Point(Maxage, 51)
+        Me.cPayPeriodPay20.Location = New System.Drawing.Point(79, 51)
         Me.cPayPeriodPay20.Name = "cPayPeriodPay20"
         Me.cPayPeriodPay20.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.cPayPeriodPay20.Properties.Appearance.Options.UseBackColor = True
@@ -147,7 +147,7 @@ Partial Class Quote_Inputs_Universal
         Me.sPayPeriodPay10.Size = New System.Drawing.Size(17, 17)
         Me.sPayPeriodPay10.TabIndex = 22
         Me.sPayPeriodPay10.TabStop = False
-        Me.cPayPeriodPay10.Location = New System.Drawing.Point(Maxage, 36)
+        Me.cPayPeriodPay10.Location = New System.Drawing.Point(79, 36)
         Me.cPayPeriodPay10.Name = "cPayPeriodPay10"
         Me.cPayPeriodPay10.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.cPayPeriodPay10.Properties.Appearance.Options.UseBackColor = True
@@ -158,7 +158,7 @@ Partial Class Quote_Inputs_Universal
         Me.cPayPeriodPay10.Properties.PictureUnchecked = CType(resources.GetObject("cPayPeriodPay10.Properties.PictureUnchecked"), System.Drawing.Image)
         Me.cPayPeriodPay10.Properties.RadioGroupIndex = 1
         Me.cPayPeriodPay10.Size = New System.Drawing.Size(17, 17)
-        Me.cPayPeriodPay10.TabIndex = Minage
+        Me.cPayPeriodPay10.TabIndex = 18
         Me.cPayPeriodPay10.TabStop = False
         Me.PayPeriodPay10Label.BackColor = System.Drawing.Color.Transparent
         Me.PayPeriodPay10Label.ForeColor = System.Drawing.Color.MidnightBlue
@@ -180,7 +180,7 @@ Partial Class Quote_Inputs_Universal
         Me.sPayPeriodLifetime.Size = New System.Drawing.Size(17, 17)
         Me.sPayPeriodLifetime.TabIndex = 21
         Me.cPayPeriodLifetime.EditValue = True
-        Me.cPayPeriodLifetime.Location = New System.Drawing.Point(Maxage, 21)
+        Me.cPayPeriodLifetime.Location = New System.Drawing.Point(79, 21)
         Me.cPayPeriodLifetime.Name = "cPayPeriodLifetime"
         Me.cPayPeriodLifetime.Properties.AutoHeight = False
         Me.cPayPeriodLifetime.Properties.Caption = ""
@@ -275,7 +275,7 @@ Partial Class Quote_Inputs_Universal
         Me.rgBuiltInLabel.ForeColor = System.Drawing.Color.MidnightBlue
         Me.rgBuiltInLabel.Location = New System.Drawing.Point(2, 147)
         Me.rgBuiltInLabel.Name = "rgBuiltInLabel"
-        Me.rgBuiltInLabel.Size = New System.Drawing.Size(Maxage, 15)
+        Me.rgBuiltInLabel.Size = New System.Drawing.Size(79, 15)
         Me.rgBuiltInLabel.TabIndex = 251
         Me.rgBuiltInLabel.Text = "Built-in Method"
         Me.rgBuiltInLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight

@@ -63,7 +63,7 @@ Partial Class Quote_Inputs_Universal
         '
         Me.PsbLabel.BackColor = System.Drawing.Color.Transparent
         Me.PsbLabel.ForeColor = System.Drawing.Color.MidnightBlue
-        Me.PsbLabel.Location = New System.Drawing.Point(Me.Minage, 78)
+        Me.PsbLabel.Location = New System.Drawing.Point(18, 78)
         Me.PsbLabel.Name = "PsbLabel"
         Me.PsbLabel.Size = New System.Drawing.Size(147, 15)
         Me.PsbLabel.TabIndex = 243
@@ -98,7 +98,7 @@ Partial Class Quote_Inputs_Universal
         '
         Me.MonthlyHhcLabel.BackColor = System.Drawing.Color.Transparent
         Me.MonthlyHhcLabel.ForeColor = System.Drawing.Color.MidnightBlue
-        Me.MonthlyHhcLabel.Location = New System.Drawing.Point(Me.Minage, 36)
+        Me.MonthlyHhcLabel.Location = New System.Drawing.Point(18, 36)
         Me.MonthlyHhcLabel.Name = "MonthlyHhcLabel"
         Me.MonthlyHhcLabel.Size = New System.Drawing.Size(147, 15)
         Me.MonthlyHhcLabel.TabIndex = 229
@@ -109,7 +109,7 @@ Partial Class Quote_Inputs_Universal
         '
         Me.ZeroDayLabel.BackColor = System.Drawing.Color.Transparent
         Me.ZeroDayLabel.ForeColor = System.Drawing.Color.MidnightBlue
-        Me.ZeroDayLabel.Location = New System.Drawing.Point(Me.Minage, 21)
+        Me.ZeroDayLabel.Location = New System.Drawing.Point(18, 21)
         Me.ZeroDayLabel.Name = "ZeroDayLabel"
         Me.ZeroDayLabel.Size = New System.Drawing.Size(147, 15)
         Me.ZeroDayLabel.TabIndex = 122
@@ -234,7 +234,7 @@ Partial Class Quote_Inputs_Universal
         '
         Me.CashLabel.BackColor = System.Drawing.Color.Transparent
         Me.CashLabel.ForeColor = System.Drawing.Color.MidnightBlue
-        Me.CashLabel.Location = New System.Drawing.Point(Me.Minage, 51)
+        Me.CashLabel.Location = New System.Drawing.Point(18, 51)
         Me.CashLabel.Name = "CashLabel"
         Me.CashLabel.Size = New System.Drawing.Size(68, 15)
         Me.CashLabel.TabIndex = 232
@@ -275,7 +275,7 @@ Partial Class Quote_Inputs_Universal
         '
         Me.CFBILabel.BackColor = System.Drawing.Color.Transparent
         Me.CFBILabel.ForeColor = System.Drawing.Color.MidnightBlue
-        Me.CFBILabel.Location = New System.Drawing.Point(Me.Minage, 96)
+        Me.CFBILabel.Location = New System.Drawing.Point(18, 96)
         Me.CFBILabel.Name = "CFBILabel"
         Me.CFBILabel.Size = New System.Drawing.Size(147, 15)
         Me.CFBILabel.TabIndex = 243

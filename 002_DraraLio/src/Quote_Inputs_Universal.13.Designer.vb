@@ -295,7 +295,7 @@ Partial Class Quote_Inputs_Universal
         Me.sGroup15Percent.Size = New System.Drawing.Size(17, 17)
         Me.sGroup15Percent.TabIndex = 122
         Me.sGroup15Percent.TabStop = False
-        Me.cGroup15Percent.Location = New System.Drawing.Point(Maxage, 66)
+        Me.cGroup15Percent.Location = New System.Drawing.Point(79, 66)
         Me.cGroup15Percent.Name = "cGroup15Percent"
         Me.cGroup15Percent.Properties.AutoHeight = False
         Me.cGroup15Percent.Properties.Caption = ""
@@ -327,7 +327,7 @@ Partial Class Quote_Inputs_Universal
         Me.sGroup10Percent.Size = New System.Drawing.Size(17, 17)
         Me.sGroup10Percent.TabIndex = 121
         Me.sGroup10Percent.TabStop = False
-        Me.cGroup10Percent.Location = New System.Drawing.Point(Maxage, 51)
+        Me.cGroup10Percent.Location = New System.Drawing.Point(79, 51)
         Me.cGroup10Percent.Name = "cGroup10Percent"
         Me.cGroup10Percent.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.cGroup10Percent.Properties.Appearance.Options.UseBackColor = True
@@ -361,7 +361,7 @@ Partial Class Quote_Inputs_Universal
         Me.sGroup5Percent.Size = New System.Drawing.Size(17, 17)
         Me.sGroup5Percent.TabIndex = 120
         Me.sGroup5Percent.TabStop = False
-        Me.cGroup5Percent.Location = New System.Drawing.Point(Maxage, 36)
+        Me.cGroup5Percent.Location = New System.Drawing.Point(79, 36)
         Me.cGroup5Percent.Name = "cGroup5Percent"
         Me.cGroup5Percent.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.cGroup5Percent.Properties.Appearance.Options.UseBackColor = True
@@ -394,7 +394,7 @@ Partial Class Quote_Inputs_Universal
         Me.sGroupNone.Size = New System.Drawing.Size(17, 17)
         Me.sGroupNone.TabIndex = 119
         Me.cGroupNone.EditValue = True
-        Me.cGroupNone.Location = New System.Drawing.Point(Maxage, 21)
+        Me.cGroupNone.Location = New System.Drawing.Point(79, 21)
         Me.cGroupNone.Name = "cGroupNone"
         Me.cGroupNone.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.cGroupNone.Properties.Appearance.Options.UseBackColor = True

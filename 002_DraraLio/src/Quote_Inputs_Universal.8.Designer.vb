@@ -562,7 +562,7 @@ Partial Class Quote_Inputs_Universal
         Me.cSecurity.TabStop = False
         Me.SecurityLabel.BackColor = System.Drawing.Color.Transparent
         Me.SecurityLabel.ForeColor = System.Drawing.Color.MidnightBlue
-        Me.SecurityLabel.Location = New System.Drawing.Point(Me.Minage, 36)
+        Me.SecurityLabel.Location = New System.Drawing.Point(18, 36)
         Me.SecurityLabel.Name = "SecurityLabel"
         Me.SecurityLabel.Size = New System.Drawing.Size(84, 15)
         Me.SecurityLabel.TabIndex = 229

@@ -10,7 +10,7 @@ Partial Public Class Quote_Inputs_Universal
         Me.cSsb.TabStop = False
         Me.SsbLabel.BackColor = System.Drawing.Color.Transparent
         Me.SsbLabel.ForeColor = System.Drawing.Color.MidnightBlue
-        Me.SsbLabel.Location = New System.Drawing.Point(Minage, 21)
+        Me.SsbLabel.Location = New System.Drawing.Point(18, 21)
         Me.SsbLabel.Name = "SsbLabel"
         Me.SsbLabel.Size = New System.Drawing.Size(84, 15)
         Me.SsbLabel.TabIndex = 122
@@ -74,7 +74,7 @@ Partial Public Class Quote_Inputs_Universal
         '
         'cIndemnityNhfAlfHhc
         '
-        Me.cIndemnityNhfAlfHhc.Location = New System.Drawing.Point(Maxage, 66)
+        Me.cIndemnityNhfAlfHhc.Location = New System.Drawing.Point(79, 66)
         Me.cIndemnityNhfAlfHhc.Name = "cIndemnityNhfAlfHhc"
         Me.cIndemnityNhfAlfHhc.Properties.AutoHeight = False
         Me.cIndemnityNhfAlfHhc.Properties.Caption = ""
@@ -115,7 +115,7 @@ Partial Public Class Quote_Inputs_Universal
         '
         'cIndemnityNhfAlf
         '
-        Me.cIndemnityNhfAlf.Location = New System.Drawing.Point(Maxage, 51)
+        Me.cIndemnityNhfAlf.Location = New System.Drawing.Point(79, 51)
         Me.cIndemnityNhfAlf.Name = "cIndemnityNhfAlf"
         Me.cIndemnityNhfAlf.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.cIndemnityNhfAlf.Properties.Appearance.Options.UseBackColor = True
@@ -158,7 +158,7 @@ Partial Public Class Quote_Inputs_Universal
         '
         'cIndemnityNhfOnly
         '
-        Me.cIndemnityNhfOnly.Location = New System.Drawing.Point(Maxage, 36)
+        Me.cIndemnityNhfOnly.Location = New System.Drawing.Point(79, 36)
         Me.cIndemnityNhfOnly.Name = "cIndemnityNhfOnly"
         Me.cIndemnityNhfOnly.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.cIndemnityNhfOnly.Properties.Appearance.Options.UseBackColor = True
@@ -200,7 +200,7 @@ Partial Public Class Quote_Inputs_Universal
         'cIndemnityNone
         '
         Me.cIndemnityNone.EditValue = True
-        Me.cIndemnityNone.Location = New System.Drawing.Point(Maxage, 21)
+        Me.cIndemnityNone.Location = New System.Drawing.Point(79, 21)
         Me.cIndemnityNone.Name = "cIndemnityNone"
         Me.cIndemnityNone.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.cIndemnityNone.Properties.Appearance.Options.UseBackColor = True
@@ -239,7 +239,7 @@ Partial Public Class Quote_Inputs_Universal
         'cIndemnityImage
         '
         Me.cIndemnityImage.EditValue = resources.GetObject("cIndemnityImage.EditValue")
-        Me.cIndemnityImage.Location = New System.Drawing.Point(Maxage, 1)
+        Me.cIndemnityImage.Location = New System.Drawing.Point(79, 1)
         Me.cIndemnityImage.Name = "cIndemnityImage"
         Me.cIndemnityImage.Properties.AllowFocused = False
         Me.cIndemnityImage.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
@@ -307,7 +307,7 @@ Partial Public Class Quote_Inputs_Universal
         Me.modeOther.Properties.DropDownRows = 10
         Me.modeOther.Properties.Items.AddRange(New Object() {"Annual", "Semi Annual", "Quarterly", "Monthly", "9 Payments", "10 Payments", "11 Payments", "24 Payments", "26 Payments", "52 Payments"})
         Me.modeOther.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
-        Me.modeOther.Size = New System.Drawing.Size(80, Minage)
+        Me.modeOther.Size = New System.Drawing.Size(80, 18)
         Me.modeOther.TabIndex = 161
         '
         'sModeMonthly
@@ -327,7 +327,7 @@ Partial Public Class Quote_Inputs_Universal
         '
         'cModeMonthly
         '
-        Me.cModeMonthly.Location = New System.Drawing.Point(Maxage, 66)
+        Me.cModeMonthly.Location = New System.Drawing.Point(79, 66)
         Me.cModeMonthly.Name = "cModeMonthly"
         Me.cModeMonthly.Properties.AutoHeight = False
         Me.cModeMonthly.Properties.Caption = ""
@@ -370,7 +370,7 @@ Partial Public Class Quote_Inputs_Universal
         '
         'cModeQuarterly
         '
-        Me.cModeQuarterly.Location = New System.Drawing.Point(Maxage, 51)
+        Me.cModeQuarterly.Location = New System.Drawing.Point(79, 51)
         Me.cModeQuarterly.Name = "cModeQuarterly"
         Me.cModeQuarterly.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.cModeQuarterly.Properties.Appearance.Options.UseBackColor = True
@@ -413,7 +413,7 @@ Partial Public Class Quote_Inputs_Universal
         '
         'cModeSemiAnnual
         '
-        Me.cModeSemiAnnual.Location = New System.Drawing.Point(Maxage, 36)
+        Me.cModeSemiAnnual.Location = New System.Drawing.Point(79, 36)
         Me.cModeSemiAnnual.Name = "cModeSemiAnnual"
         Me.cModeSemiAnnual.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.cModeSemiAnnual.Properties.Appearance.Options.UseBackColor = True
@@ -455,7 +455,7 @@ Partial Public Class Quote_Inputs_Universal
         'cModeAnnual
         '
         Me.cModeAnnual.EditValue = True
-        Me.cModeAnnual.Location = New System.Drawing.Point(Maxage, 21)
+        Me.cModeAnnual.Location = New System.Drawing.Point(79, 21)
         Me.cModeAnnual.Name = "cModeAnnual"
         Me.cModeAnnual.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.cModeAnnual.Properties.Appearance.Options.UseBackColor = True
@@ -554,7 +554,7 @@ Partial Public Class Quote_Inputs_Universal
         '
         'cRopBeforeAge65
         '
-        Me.cRopBeforeAge65.Location = New System.Drawing.Point(Maxage, 36)
+        Me.cRopBeforeAge65.Location = New System.Drawing.Point(79, 36)
         Me.cRopBeforeAge65.Name = "cRopBeforeAge65"
         Me.cRopBeforeAge65.Properties.AutoHeight = False
         Me.cRopBeforeAge65.Properties.Caption = ""
@@ -595,7 +595,7 @@ Partial Public Class Quote_Inputs_Universal
         '
         'cRopLessClaims
         '
-        Me.cRopLessClaims.Location = New System.Drawing.Point(Maxage, 66)
+        Me.cRopLessClaims.Location = New System.Drawing.Point(79, 66)
         Me.cRopLessClaims.Name = "cRopLessClaims"
         Me.cRopLessClaims.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.cRopLessClaims.Properties.Appearance.Options.UseBackColor = True
@@ -638,7 +638,7 @@ Partial Public Class Quote_Inputs_Universal
         '
         'cRopFull
         '
-        Me.cRopFull.Location = New System.Drawing.Point(Maxage, 51)
+        Me.cRopFull.Location = New System.Drawing.Point(79, 51)
         Me.cRopFull.Name = "cRopFull"
         Me.cRopFull.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.cRopFull.Properties.Appearance.Options.UseBackColor = True
@@ -680,7 +680,7 @@ Partial Public Class Quote_Inputs_Universal
         'cRopNone
         '
         Me.cRopNone.EditValue = True
-        Me.cRopNone.Location = New System.Drawing.Point(Maxage, 21)
+        Me.cRopNone.Location = New System.Drawing.Point(79, 21)
         Me.cRopNone.Name = "cRopNone"
         Me.cRopNone.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.cRopNone.Properties.Appearance.Options.UseBackColor = True
