@@ -8,6 +8,7 @@ Public Class report_alternate_alf
     ''' same_as_quote value. The premium columns are bound to premium_1 through premium_7.
     ''' </summary>
     Private Sub Detail_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles Detail.BeforePrint
+        ' All seven borders are cleared first, so a value outside 1 to 7 leaves none.
         Me.premium1.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.premium2.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.premium3.Borders = DevExpress.XtraPrinting.BorderSide.None
@@ -30,15 +31,6 @@ Public Class report_alternate_alf
                 Me.premium6.Borders = DevExpress.XtraPrinting.BorderSide.All
             Case 7
                 Me.premium7.Borders = DevExpress.XtraPrinting.BorderSide.All
-            ' Any value outside 1 to 7 removes the border from all seven premium cells.
-            Case Else
-                Me.premium1.Borders = DevExpress.XtraPrinting.BorderSide.None
-                Me.premium2.Borders = DevExpress.XtraPrinting.BorderSide.None
-                Me.premium3.Borders = DevExpress.XtraPrinting.BorderSide.None
-                Me.premium4.Borders = DevExpress.XtraPrinting.BorderSide.None
-                Me.premium5.Borders = DevExpress.XtraPrinting.BorderSide.None
-                Me.premium6.Borders = DevExpress.XtraPrinting.BorderSide.None
-                Me.premium7.Borders = DevExpress.XtraPrinting.BorderSide.None
         End Select
     End Sub
 

@@ -19,8 +19,8 @@ Public Class report_alternate_inflation
 
     Private Sub Detail_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Detail.BeforePrint
 
-        ' The value picks the premium column, 1 to 6, that matches the current quote. A Nothing
-        ' value converts to 0 and lands in Case Else.
+        ' The value picks the premium column, 1 to 6, that matches the current quote. All borders
+        ' are cleared first, so a Nothing value, which converts to 0, outlines none.
         premium1.Borders = DevExpress.XtraPrinting.BorderSide.None
         premium2.Borders = DevExpress.XtraPrinting.BorderSide.None
         premium3.Borders = DevExpress.XtraPrinting.BorderSide.None
@@ -40,17 +40,6 @@ Public Class report_alternate_inflation
                 premium5.Borders = DevExpress.XtraPrinting.BorderSide.All
             Case 6
                 premium6.Borders = DevExpress.XtraPrinting.BorderSide.All
-
-            ' All borders are cleared before the Select. Cases 1 to 6 then outline one column and
-            ' leave the other five clear.
-            Case Else
-                'reset everything:
-                premium1.Borders = DevExpress.XtraPrinting.BorderSide.None
-                premium2.Borders = DevExpress.XtraPrinting.BorderSide.None
-                premium3.Borders = DevExpress.XtraPrinting.BorderSide.None
-                premium4.Borders = DevExpress.XtraPrinting.BorderSide.None
-                premium5.Borders = DevExpress.XtraPrinting.BorderSide.None
-                premium6.Borders = DevExpress.XtraPrinting.BorderSide.None
         End Select
 
     End Sub
