@@ -60,11 +60,11 @@ Partial Module generateIllustrations
 
             'depending on cquote.showwatermark is true, then display the watermark
             If (cquote.showWatermark) Then
-                ' The watermark belongs to the assembled report, not to one quote, so each pass
-                ' overwrites the value set by the previous quote.
+                ' The watermark belongs to the assembled report, not to one quote, so once a quote
+                ' sets it, no later quote clears it.
                 assembled_report.Watermark.Text = "NO LONGER AVAILABLE FOR SALE"
-            Else
-                'must make sure the text is set to nothing after having it show once, otherwise the watermark will remain
+            ElseIf (quoteID = 1) Then
+                'must make sure the text is set to nothing at the first quote, otherwise the designer's watermark will remain
                 assembled_report.Watermark.Text = ""
             End If
 

@@ -253,6 +253,24 @@ Public Class IllustrationTests
     End Sub
 
     ''' <summary>
+    ''' The watermark is the whole batch's: a quote no longer for sale keeps it when a quote for
+    ''' sale follows, and a batch of quotes for sale has none.
+    ''' </summary>
+    <Fact>
+    Public Sub AQuoteNoLongerForSaleKeepsTheWatermarkOfItsBatch()
+        Dim watermark = Function(noLongerForSale As Boolean())
+                            Dim insured As New Inputs With {.State = State.Alabama, .Age = 50, .Married = Married.SingleOneInsured}
+                            Dim quotes As New Collection
+                            For Each marked In noLongerForSale
+                                quotes.Add(New quoteToPrint(insured, insured) With {.showWatermark = marked})
+                            Next
+                            Return generateIllustrations.assembleALLReports(quotes).Watermark.Text
+                        End Function
+        Assert.Equal("NO LONGER AVAILABLE FOR SALE", watermark({True, False}))
+        Assert.Equal("", watermark({False}))
+    End Sub
+
+    ''' <summary>
     ''' A double-click on the print dialog's header icon opens the hidden options; "Remove Dark
     ''' Report Banners" is kept for the next start (and cleared again there).
     ''' </summary>
